@@ -1,0 +1,3 @@
+Public Class frmReferences
+
+End Class

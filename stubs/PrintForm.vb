@@ -1,0 +1,55 @@
+' Stand-in for the PrintForm component of the Visual Basic PowerPacks, which cannot be had here.
+' Only the members that the forms use. It takes the window's image and prints it through
+' System.Drawing.Printing.PrintDocument.
+
+Namespace Global.Microsoft.VisualBasic.PowerPacks.Printing
+
+    Public Class PrintForm
+        Inherits System.ComponentModel.Component
+
+        ' FullWindow is 2: two forms pass the number 2 to print the whole window.
+        Public Enum PrintOption
+            ClientAreaOnly = 1
+            FullWindow = 2
+            CompatibleModeFullWindow = 3
+        End Enum
+
+        Public Property Form As Form
+        Public Property PrintAction As System.Drawing.Printing.PrintAction = System.Drawing.Printing.PrintAction.PrintToPrinter
+        ' Nothing means the default printer.
+        Public Property PrinterSettings As System.Drawing.Printing.PrinterSettings
+        Public Property PrintFileName As String
+
+        Public Sub New(ByVal container As System.ComponentModel.IContainer)
+            container.Add(Me)
+        End Sub
+
+        Public Sub Print()
+            Print(Form, PrintOption.FullWindow)
+        End Sub
+
+        Public Sub Print(ByVal printForm As Form, ByVal printFlags As PrintOption)
+            Dim image As New Bitmap(printForm.Width, printForm.Height)
+            printForm.DrawToBitmap(image, New Rectangle(0, 0, printForm.Width, printForm.Height))
+            If printFlags = PrintOption.ClientAreaOnly Then
+                Dim origin As Point = printForm.PointToScreen(Point.Empty)
+                Dim area As New Rectangle(origin.X - printForm.Left, origin.Y - printForm.Top, printForm.ClientSize.Width, printForm.ClientSize.Height)
+                area.Intersect(New Rectangle(Point.Empty, image.Size))
+                image = image.Clone(area, image.PixelFormat)
+            End If
+
+            Dim document As New System.Drawing.Printing.PrintDocument
+            If PrinterSettings IsNot Nothing Then document.PrinterSettings = PrinterSettings
+            If PrintAction = System.Drawing.Printing.PrintAction.PrintToFile Then
+                document.PrinterSettings.PrintToFile = True
+                document.PrinterSettings.PrintFileName = PrintFileName
+            End If
+            AddHandler document.PrintPage, Sub(sender As Object, e As System.Drawing.Printing.PrintPageEventArgs)
+                                               e.Graphics.DrawImage(image, e.MarginBounds.Location)
+                                           End Sub
+            document.Print()
+        End Sub
+
+    End Class
+
+End Namespace
