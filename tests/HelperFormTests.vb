@@ -1,0 +1,41 @@
+Public Class HelperFormTests
+
+    Private Function Convert(ByVal category As String, ByVal value As String, ByVal fromUnit As String, ByVal toUnit As String) As String
+        Dim form As New frmUnitConversion
+        form.Show()
+        form.cboCategory.Text = category
+        form.txtbxValue.Text = value
+        form.cboFrom.Text = fromUnit
+        form.cboTo.Text = toUnit
+        form.btnCalculate.PerformClick()
+        Convert = form.lblOutput.Text
+        ' an empty or non-numeric value leaves the result alone
+        form.txtbxValue.Text = "x"
+        form.btnCalculate.PerformClick()
+        Assert.Equal(Convert, form.lblOutput.Text)
+        form.Dispose()
+    End Function
+
+    <Fact>
+    Public Sub UnitConversionConvertsThroughFactorsAndTemperatureOffsets()
+        Assert.Equal("2402.77", Convert("Density", "150", "pcf", "kg/m^3"))
+        Assert.Equal("212", Convert("Temperature", "100", "C", "F"))
+        Assert.Equal("-40", Convert("Temperature", "-40", "F", "C"))
+    End Sub
+
+    <Fact>
+    Public Sub ReferencesOpenFromACalculationFormAndListTheSixReferences()
+        Dim form As New frmChannelQ
+        form.Show()
+        form.ReferenceToolStripMenuItem.PerformClick()
+        Dim references As frmReferences = form.OwnedForms.OfType(Of frmReferences)().Single()
+        Dim items = references.lstReferences.Items.Cast(Of String)().ToList()
+        Assert.Equal(6, items.Count)
+        For Each subject In {"Concrete Floor Slabs", "Drainage", "Geometric Design of Roads", "Pavement Design", "Wastewater Collection/Pumping", "Water Distribution"}
+            Assert.Contains(items, Function(i) i.StartsWith("Unified Facilities Criteria") And i.EndsWith(subject))
+        Next
+        references.Dispose()
+        form.Dispose()
+    End Sub
+
+End Class
