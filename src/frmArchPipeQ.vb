@@ -134,6 +134,8 @@ Public Class frmArchPipeQ
                 myStream.WriteLine("ThreeFourths")
             ElseIf rbtnHalf.Checked = True Then
                 myStream.WriteLine("Half")
+            Else
+                myStream.WriteLine("") 'no option chosen: the line stays, empty
             End If
             myStream.WriteLine(txtbxD.Text)
             myStream.WriteLine(txtbxB.Text)

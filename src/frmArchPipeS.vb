@@ -118,6 +118,8 @@ Public Class frmArchPipeS
                 strmWrite.WriteLine("ThreeFourths")
             ElseIf rbtnHalf.Checked = True Then
                 strmWrite.WriteLine("Half")
+            Else
+                strmWrite.WriteLine("") 'no option chosen: the line stays, empty
             End If
             strmWrite.WriteLine(txtbxD.Text)
             strmWrite.WriteLine(txtbxB.Text)

@@ -121,7 +121,7 @@ Public Class frmCulvertOvalOC
             'H = ((2.364(1+Ke)/(BD)^2) + (334.0n^2L)/(BD)^2(D^(4/3)))(Q/10)^2
 
             dblOutputH = ((2.364 * (1 + dblInputKe)) / (dblB * dblD) ^ 2 + _
-                         ((334 * (dblInputn ^ 2) * dblL) / (dblB * dblD) ^ 2) * (dblD ^ (4 / 3))) * ((dblQ / 10) ^ 2)
+                         ((334 * (dblInputn ^ 2) * dblL) / (dblB * dblD) ^ 2) / (dblD ^ (4 / 3))) * ((dblQ / 10) ^ 2)
 
 
             'convert to metric if necessary

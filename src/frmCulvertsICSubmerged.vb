@@ -171,4 +171,15 @@ Public Class frmCulvertsICSubmerged
     Private Sub TablesToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TablesToolStripMenuItem.Click
         Process.Start("C:\Program Files\CE Calc\References\Design Coefficient Tables.pdf")
     End Sub
+
+    Private Sub btnClear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClear.Click
+        txtbxTitle.Text = ""
+        txtbxA.Text = ""
+        txtbxQ.Text = ""
+        txtbxS.Text = ""
+        txtbxD.Text = ""
+        txtbxc.Text = ""
+        txtbxY.Text = ""
+        lblOutputHW.Text = ""
+    End Sub
 End Class

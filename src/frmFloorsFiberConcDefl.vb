@@ -1028,10 +1028,11 @@ Public Class frmFloorsFiberConcDefl
             If Not (dblInputT > 10 Or dblInputT < 5 Or dblInputk > 500 Or dblInputk < 25) Then 'Keeps the "Invalid" message
                 If cbxMetric.Checked = True Then 'If metric units are selected
                     ' 25.4 mm per inch, so a table value of 0.045 in is shown as 1.143 mm.
-                    dblOutput = dblOutput * 25.4 'Converts output to mm
+                    ' FormatNumber rounds to three decimals and groups digits by the current culture.
+                    lblOutput.Text = FormatNumber((dblOutput * 25.4).ToString, 3) 'Shows output in mm
+                Else
+                    lblOutput.Text = FormatNumber(dblOutput.ToString, 3)
                 End If
-                ' FormatNumber rounds to three decimals and groups digits by the current culture.
-                lblOutput.Text = FormatNumber(dblOutput.ToString, 3)
             End If
         End If 'End if statement that checks if the input is a number
     End Sub
@@ -1079,6 +1080,8 @@ Public Class frmFloorsFiberConcDefl
                 NewFile.WriteLine("100")
             ElseIf Me.rbtn120.Checked = True Then
                 NewFile.WriteLine("onetwenty")
+            Else
+                NewFile.WriteLine("") 'no option chosen: the line stays, empty
             End If
             ' The displayed text is saved as it is, including "Invalid T", "Invalid k" or an empty
             ' string.

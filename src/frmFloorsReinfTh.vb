@@ -106,6 +106,8 @@ Public Class frmFloorsReinfTh
                 strmWrite.WriteLine("One")
             ElseIf btnTwo.Checked = True Then
                 strmWrite.WriteLine("Two")
+            Else
+                strmWrite.WriteLine("") 'no option chosen: the line stays, empty
             End If
 
 

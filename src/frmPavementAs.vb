@@ -24,7 +24,7 @@ Public Class frmPavementAs
             If cbxMetric.Checked Then
                 dblL = dblL * 3.280839895
                 dblFs = dblFs * 0.1450377
-                dblw = dblw * 0.6242796
+                dblw = dblw * 0.06242796
             End If
             ' As = F·L·w / (2·Fs), always worked in ft, pcf and psi. For example, F = 1.5, L = 40
             ' ft, w = 150 pcf and Fs = 43000 psi give 9000 / 86000 ≈ 0.10 sq in. If Fs is zero,

@@ -22,10 +22,10 @@ Public Class frmPavementSN
     Dim blnInputa3 As Boolean
     Dim dblInputa3 As Double
     Dim strInputtad As String
-    Dim blnInputtad As Boolean
+    Dim blnInputtad As Boolean = True
     Dim dblInputtad As Double
     Dim strInputa4 As String
-    Dim blnInputa4 As Boolean
+    Dim blnInputa4 As Boolean = True
     Dim dblInputa4 As Double
 
     Dim dblOutputSN As Double

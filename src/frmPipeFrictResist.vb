@@ -52,7 +52,7 @@ Public Class frmPipeFrictResist
             If (cbxMetric.Checked = True) Then
                 dblInputA = dblInputA * 3.280839893
                 dblInputCs = dblInputCs * 0.020885434304149134
-                dblInputw = dblInputw * 0.6242796
+                dblInputw = dblInputw * 0.06242796
                 dblInputH = dblInputH * 3.280839895
                 dblInputD = dblInputD * 0.03937007874
             End If
@@ -63,7 +63,7 @@ Public Class frmPipeFrictResist
 
             ' 0.01745329252 converts degrees to radians, and the angle is scaled by fp before the
             ' tangent.
-            dblOutputf = dblInputA * dblInputfc * dblInputCs + 3.1416 * dblInputw * dblInputR * dblInputD * Math.Tan(dblInputAngle * 0.01745329252 * dblInputfp)
+            dblOutputf = dblInputA * dblInputfc * dblInputCs + 3.1416 * dblInputw * dblInputR * dblInputH * dblInputD * Math.Tan(dblInputAngle * 0.01745329252 * dblInputfp)
 
             ' Squaring and then taking the square root gives the absolute tangent, as in the
             ' label's formula. Example: Angle 30 gives tan(60 deg) = 1.732, so the squared factor

@@ -93,7 +93,7 @@ Public Class frmPumpDesign
         ElseIf blnInputTDH = True And blnInputCFS = True And blnInputPumpE = True And blnInputMotorE = True Then
             If cbxMetric.Checked = True Then
                 dblInputTDH *= 3.280839893
-                dblInputCFS *= 0.02831685
+                dblInputCFS *= 35.31466672
             End If
             ' 62.4 lb/ft3 of water * cfs * ft, over 550 ft-lb/s per hp; 1 cfs at 100 ft gives
             ' 11.345 hp.

@@ -114,6 +114,8 @@ Public Class frmRndPipeV
                 swOutfile.WriteLine("ThreeFourths")
             ElseIf rbtnHalf.Checked = True Then
                 swOutfile.WriteLine("Half")
+            Else
+                swOutfile.WriteLine("") 'no option chosen: the line stays, empty
             End If
 
             swOutfile.WriteLine(txtbxD.Text)

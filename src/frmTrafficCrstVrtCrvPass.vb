@@ -20,19 +20,25 @@ Public Class frmTrafficCrstVrtCrvPass
     Private Sub btnCalculate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCalculate.Click
         ' With any flag False, nothing is recomputed and both labels keep their previous text.
         If blnInputG1 = True And blnInputG2 = True And blnInputS = True Then
+            Dim dblS As Double = dblInputS 'working copy of S, in feet
+            Dim dblLCUnit As Double = 1 'feet per shown unit of LC
+            If cbxMetric.Checked = True Then
+                dblS *= 3.280839895 'convert to feet
+                dblLCUnit = 0.3048 'LC is shown in metres
+            End If
             ' Case LC > S. Example: G1 = 3, G2 = -3, S = 1000 gives 6 * 1000000 / 3093 = 1939.87.
-            dblOutputLC1 = (dblInputG1 - dblInputG2) * dblInputS ^ 2 / 3093
+            dblOutputLC1 = (dblInputG1 - dblInputG2) * dblS ^ 2 / 3093
             ' Case LC < S. The same inputs give 2000 - 3093 / 6 = 1484.50.
-            dblOutputLC2 = 2 * dblInputS - 3093 / (dblInputG1 - dblInputG2)
-            If dblOutputLC1 > dblInputS Then
+            dblOutputLC2 = 2 * dblS - 3093 / (dblInputG1 - dblInputG2)
+            If dblOutputLC1 > dblS Then
                 lblOutputLC.Text = "LC > S"
-                lblOutput.Text = FormatNumber(dblOutputLC1.ToString, 2)
+                lblOutput.Text = FormatNumber((dblOutputLC1 * dblLCUnit).ToString, 2)
             End If
             ' This is checked after the first case, so when both conditions hold this result
             ' replaces the first one.
-            If dblOutputLC2 <= dblInputS Then
+            If dblOutputLC2 <= dblS Then
                 lblOutputLC.Text = "LC < S"
-                lblOutput.Text = FormatNumber(dblOutputLC2.ToString, 2)
+                lblOutput.Text = FormatNumber((dblOutputLC2 * dblLCUnit).ToString, 2)
             End If
         End If
     End Sub

@@ -26,7 +26,7 @@ Public Class frmTrenchLDRigidPipe
             ' Metric inputs are scaled into the English units the formula expects, and the result
             ' is scaled back below.
             If cbxMetric.Checked = True Then
-                dblW = dblW * 0.6242796
+                dblW = dblW * 0.06242796
                 dblBt = dblBt * 0.03937007874
             End If
 

@@ -10,11 +10,24 @@ Friend Class FormDriver
         driver.InvokeOnClick(target, EventArgs.Empty)
     End Sub
 
+    ' Types each "name=value" into the form's control of that name, then clicks the button named.
+    Public Shared Sub Calculate(ByVal form As Form, ByVal button As String, ByVal ParamArray inputs() As String)
+        For Each pair In inputs
+            Dim parts = pair.Split("="c)
+            form.Controls.Find(parts(0), True).Single().Text = parts(1)
+        Next
+        Click(form.Controls.Find(button, True).Single())
+    End Sub
+
+    Public Shared Function Shown(ByVal form As Form, ByVal name As String) As String
+        Return form.Controls.Find(name, True).Single().Text
+    End Function
+
     ' Runs action, answering the first form of type T that opens (modal ones included) with answer.
-    Public Shared Sub Answer(Of T As Form)(ByVal action As Action, ByVal answer As Action(Of T))
+    Public Shared Sub Answer(Of T As Form)(ByVal action As Action, ByVal answer As Action(Of T), Optional ByVal typeName As String = Nothing)
         Dim timer As New Timer With {.Interval = 50}
         AddHandler timer.Tick, Sub()
-                                   Dim found As T = Application.OpenForms.OfType(Of T)().FirstOrDefault()
+                                   Dim found As T = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(f) f.Visible And (typeName Is Nothing OrElse f.GetType().Name = typeName))
                                    If found IsNot Nothing Then
                                        timer.Stop()
                                        answer(found)
@@ -26,5 +39,24 @@ Friend Class FormDriver
         Finally
             timer.Dispose()
         End Try
+    End Sub
+
+    Public Shared Function All(Of T As Control)(ByVal parent As Control) As List(Of T)
+        Dim found = parent.Controls.OfType(Of T)().ToList()
+        For Each child As Control In parent.Controls
+            found.AddRange(All(Of T)(child))
+        Next
+        Return found
+    End Function
+
+    ' Clicks File > Save or File > Open and answers the file dialog with path.
+    Public Shared Sub File(ByVal form As Form, ByVal command As String, ByVal path As String)
+        Dim menu = All(Of MenuStrip)(form).Single().Items.OfType(Of ToolStripMenuItem)().Single(Function(m) m.Text = "File")
+        Dim item = menu.DropDownItems.OfType(Of ToolStripMenuItem)().Single(Function(m) m.Text = command)
+        Answer(Of Form)(Sub() item.PerformClick(),
+                        Sub(dialog)
+                            All(Of ComboBox)(dialog).First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = path
+                            All(Of Button)(dialog).First(Function(b) b.Text.Replace("&", "") = command).PerformClick()
+                        End Sub, "DialogForm")
     End Sub
 End Class

@@ -1,0 +1,17 @@
+Public Class FloorTests
+
+    <Fact>
+    Public Sub FiberDeflectionConvertsOnlyWhatIsShown()
+        ' 130 mm = 5.12 in, 27 MPa/m = 100 pci, 25 kips: 0.021 in = 0.533 mm
+        Dim form As New frmFloorsFiberConcDefl
+        form.cbxMetric.Checked = True
+        form.rbtn25.Checked = True
+        FormDriver.Calculate(form, "btnCalculate", "txtbxT=130", "txtbxk=27")
+        Assert.Equal("0.533", form.lblOutput.Text)
+        ' 121.5 MPa/m = 450 pci falls in no table row: the previous result is shown again
+        FormDriver.Calculate(form, "btnCalculate", "txtbxk=121.5")
+        FormDriver.Click(form.btnCalculate)
+        Assert.Equal("0.533", form.lblOutput.Text)
+    End Sub
+
+End Class
