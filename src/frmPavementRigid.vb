@@ -74,7 +74,7 @@ Public Class frmPavementRigid
             ' By here all inputs are in psi, pci and inches. Math.Log10 returns NaN for zero or
             ' negative arguments, so dPSI must be positive and D^0.75 must exceed 1.132 (D above
             ' about 1.18 in), or the result is NaN.
-            dblOutputESAL = 10 ^ (dblInputZR * dblInputSo + 7.35 * (Math.Log10(dblInputD + 1)) - 0.06 + Math.Log10(dblInputdPSI / 3 / (1 + 1.624 * 10 ^ 7 / (dblInputD + 1) ^ 8.46)) + 1.3504 * dblInputpt * Math.Log10(dblInputSc * dblInputCd * (dblInputD ^ 0.75 - 1.132)) / (215.63 * dblInputJ * (dblInputD ^ 0.75 - 18.42 / (dblInputEc / dblInputk) ^ 0.25)))
+            dblOutputESAL = 10 ^ (dblInputZR * dblInputSo + 7.35 * (Math.Log10(dblInputD + 1)) - 0.06 + Math.Log10(dblInputdPSI / 3) / (1 + 1.624 * 10 ^ 7 / (dblInputD + 1) ^ 8.46) + (4.22 - 0.32 * dblInputpt) * Math.Log10(dblInputSc * dblInputCd * (dblInputD ^ 0.75 - 1.132) / (215.63 * dblInputJ * (dblInputD ^ 0.75 - 18.42 / (dblInputEc / dblInputk) ^ 0.25))))
             ' Shows two decimals with digit grouping, so 1234567.891 displays as 1,234,567.89.
             lblOutput.Text = FormatNumber(dblOutputESAL.ToString, 2)
 
