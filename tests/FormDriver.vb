@@ -10,13 +10,37 @@ Friend Class FormDriver
         driver.InvokeOnClick(target, EventArgs.Empty)
     End Sub
 
-    ' Types each "name=value" into the form's control of that name, then clicks the button named.
+    ' Types each "name=value" into the form's control of that name ("name=on" ticks a box or an
+    ' option), then clicks the button named.
     Public Shared Sub Calculate(ByVal form As Form, ByVal button As String, ByVal ParamArray inputs() As String)
         For Each pair In inputs
             Dim parts = pair.Split("="c)
-            form.Controls.Find(parts(0), True).Single().Text = parts(1)
+            Dim target = form.Controls.Find(parts(0), True).Single()
+            If parts(1) = "on" Then
+                CallByName(target, "Checked", CallType.Let, True)
+            Else
+                target.Text = parts(1)
+            End If
         Next
         Click(form.Controls.Find(button, True).Single())
+    End Sub
+
+    ' Opens the calculation form named, calculates, and returns what the output control shows.
+    Public Shared Function Result(ByVal formName As String, ByVal button As String, ByVal output As String, ByVal inputs() As String) As String
+        Using form = CType(Activator.CreateInstance(GetType(frmCECalc).Assembly.GetType("CE_Calc_Design." & formName)), Form)
+            Calculate(form, button, inputs)
+            Return Shown(form, output)
+        End Using
+    End Function
+
+    ' An empty or non-numeric input leaves the shown result alone.
+    Public Shared Sub AssertBadInputLeavesResult(ByVal form As Form, ByVal button As String, ByVal output As String, ByVal input As String)
+        Dim before = Shown(form, output)
+        Assert.NotEqual("", before)
+        For Each bad In {"", "x"}
+            Calculate(form, button, input & "=" & bad)
+            Assert.Equal(before, Shown(form, output))
+        Next
     End Sub
 
     Public Shared Function Shown(ByVal form As Form, ByVal name As String) As String
