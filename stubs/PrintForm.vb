@@ -29,14 +29,13 @@ Namespace Global.Microsoft.VisualBasic.PowerPacks.Printing
         End Sub
 
         Public Sub Print(ByVal printForm As Form, ByVal printFlags As PrintOption)
-            Dim image As New Bitmap(printForm.Width, printForm.Height)
-            printForm.DrawToBitmap(image, New Rectangle(0, 0, printForm.Width, printForm.Height))
-            If printFlags = PrintOption.ClientAreaOnly Then
-                Dim origin As Point = printForm.PointToScreen(Point.Empty)
-                Dim area As New Rectangle(origin.X - printForm.Left, origin.Y - printForm.Top, printForm.ClientSize.Width, printForm.ClientSize.Height)
-                area.Intersect(New Rectangle(Point.Empty, image.Size))
-                image = image.Clone(area, image.PixelFormat)
-            End If
+            ' the window's image as it stands on the screen: the whole window, or its client area
+            Dim area As Rectangle = printForm.Bounds
+            If printFlags = PrintOption.ClientAreaOnly Then area = printForm.RectangleToScreen(printForm.ClientRectangle)
+            Dim image As New Bitmap(area.Width, area.Height)
+            Using g As Graphics = Graphics.FromImage(image)
+                g.CopyFromScreen(area.Location, Point.Empty, area.Size)
+            End Using
 
             Dim document As New System.Drawing.Printing.PrintDocument
             If PrinterSettings IsNot Nothing Then document.PrinterSettings = PrinterSettings
