@@ -73,10 +73,15 @@ Friend Class FormDriver
         Return found
     End Function
 
+    ' The File menu's item named command.
+    Public Shared Function Menu(ByVal form As Form, ByVal command As String) As ToolStripMenuItem
+        Dim file = All(Of MenuStrip)(form).Single().Items.OfType(Of ToolStripMenuItem)().Single(Function(m) m.Text = "File")
+        Return file.DropDownItems.OfType(Of ToolStripMenuItem)().Single(Function(m) m.Text = command)
+    End Function
+
     ' Clicks File > Save or File > Open and answers the file dialog with path.
     Public Shared Sub File(ByVal form As Form, ByVal command As String, ByVal path As String)
-        Dim menu = All(Of MenuStrip)(form).Single().Items.OfType(Of ToolStripMenuItem)().Single(Function(m) m.Text = "File")
-        Dim item = menu.DropDownItems.OfType(Of ToolStripMenuItem)().Single(Function(m) m.Text = command)
+        Dim item = Menu(form, command)
         Answer(Of Form)(Sub() item.PerformClick(),
                         Sub(dialog)
                             All(Of ComboBox)(dialog).First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = path

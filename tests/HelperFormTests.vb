@@ -24,18 +24,26 @@ Public Class HelperFormTests
     End Sub
 
     <Fact>
-    Public Sub ReferencesOpenFromACalculationFormAndListTheSixReferences()
+    Public Sub StartFormAndCalculationFormsOpenReferencesAndConversion()
+        Dim start As New frmCECalc
+        FormDriver.Click(start.btnReferences)
+        FormDriver.Click(start.btnUnitConversions)
         Dim form As New frmChannelQ
-        form.Show()
         form.ReferenceToolStripMenuItem.PerformClick()
-        Dim references As frmReferences = form.OwnedForms.OfType(Of frmReferences)().Single()
-        Dim items = references.lstReferences.Items.Cast(Of String)().ToList()
+        form.ConversionsToolStripMenuItem.PerformClick()
+        For Each owner As Form In {start, form}
+            Assert.Equal({"frmReferences", "frmUnitConversion"}, owner.OwnedForms.Select(Function(f) f.GetType().Name))
+        Next
+        Dim items = form.OwnedForms.OfType(Of frmReferences)().Single().lstReferences.Items.Cast(Of String)().ToList()
         Assert.Equal(6, items.Count)
         For Each subject In {"Concrete Floor Slabs", "Drainage", "Geometric Design of Roads", "Pavement Design", "Wastewater Collection/Pumping", "Water Distribution"}
             Assert.Contains(items, Function(i) i.StartsWith("Unified Facilities Criteria") And i.EndsWith(subject))
         Next
-        references.Dispose()
+        For Each f In start.OwnedForms.Concat(form.OwnedForms).ToList()
+            f.Dispose()
+        Next
         form.Dispose()
+        start.Dispose()
     End Sub
 
 End Class
