@@ -9,13 +9,13 @@ Public Class frmUnitConversion
         {"Acceleration", "m/s^2", 3.280839895, 0.0}, {"Acceleration", "g", 32.174049, 0.0}, _
         {"Angles", "degrees", 1.0, 0.0}, {"Angles", "radians", 57.29577951, 0.0}, {"Angles", "grads", 0.9, 0.0}, _
         {"Angles", "minutes", 0.0166666667, 0.0}, {"Angles", "seconds", 0.000277777778, 0.0}, _
-        {"Area", "sf", 1.0, 0.0}, {"Area", "in^2", 0.00694444444, 0.0}, {"Area", "sm", 10.763910417, 0.0}, _
+        {"Area", "sf", 1.0, 0.0}, {"Area", "in^2", 0.00694444444, 0.0}, {"Area", "m^2", 10.763910417, 0.0}, _
         {"Area", "mm^2", 0.000010763910417, 0.0}, {"Area", "acres", 43560.0, 0.0}, {"Area", "hectares", 107639.10417, 0.0}, _
         {"Density", "pcf", 1.0, 0.0}, {"Density", "pci", 1728.0, 0.0}, {"Density", "kg/m^3", 0.06242796, 0.0}, _
         {"Density", "MPa/m", 6365.88, 0.0}, _
         {"Energy", "ft-lb", 1.0, 0.0}, {"Energy", "J", 0.737562149, 0.0}, {"Energy", "BTU", 778.169262, 0.0}, _
         {"Energy", "kWh", 2655223.74, 0.0}, _
-        {"Flow", "cfs", 1.0, 0.0}, {"Flow", "cms", 35.31466672, 0.0}, {"Flow", "gpm", 0.00222800926, 0.0}, _
+        {"Flow", "cfs", 1.0, 0.0}, {"Flow", "m^3/s", 35.31466672, 0.0}, {"Flow", "gpm", 0.00222800926, 0.0}, _
         {"Flow", "lpm", 0.000588577779, 0.0}, {"Flow", "mgd", 1.547228661, 0.0}, _
         {"Force", "lbs", 1.0, 0.0}, {"Force", "kips", 1000.0, 0.0}, {"Force", "N", 0.224808943, 0.0}, _
         {"Force", "kN", 224.808943, 0.0}, _
@@ -35,7 +35,7 @@ Public Class frmUnitConversion
         {"Velocity", "ft/s", 1.0, 0.0}, {"Velocity", "mph", 1.466666667, 0.0}, {"Velocity", "m/s", 3.280839895, 0.0}, _
         {"Velocity", "km/h", 0.911344415, 0.0}, {"Velocity", "knots", 1.687809857, 0.0}, _
         {"Volume", "cf", 1.0, 0.0}, {"Volume", "cy", 27.0, 0.0}, {"Volume", "gal", 0.133680556, 0.0}, _
-        {"Volume", "acre-ft", 43560.0, 0.0}, {"Volume", "L", 0.0353146667, 0.0}, {"Volume", "cm", 35.31466672, 0.0}}
+        {"Volume", "acre-ft", 43560.0, 0.0}, {"Volume", "L", 0.0353146667, 0.0}, {"Volume", "m^3", 35.31466672, 0.0}}
 
     Dim strInputValue As String 'value to convert
     Dim blnInputValue As Boolean 'boolean for checking value entered
