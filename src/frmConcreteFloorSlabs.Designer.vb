@@ -80,7 +80,7 @@ Partial Class frmConcreteFloorSlabs
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
         Me.MaximizeBox = False
         Me.Name = "frmConcreteFloorSlabs"
-        Me.Text = "CE CALC - Concrete Floors on Grade"
+        Me.Text = "Concrete Floors on Grade"
         Me.ResumeLayout(False)
 
     End Sub

@@ -116,7 +116,7 @@ Partial Class frmCulverts
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
         Me.MaximizeBox = False
         Me.Name = "frmCulverts"
-        Me.Text = "CE CALC - Culverts"
+        Me.Text = "Culverts"
         Me.ResumeLayout(False)
 
     End Sub

@@ -80,7 +80,7 @@ Partial Class frmForceMainsPumps
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
         Me.MaximizeBox = False
         Me.Name = "frmForceMainsPumps"
-        Me.Text = "CE CALC - Transmission Lines"
+        Me.Text = "Transmission Lines"
         Me.ResumeLayout(False)
 
     End Sub

@@ -104,7 +104,7 @@ Partial Class frmGravitySewer
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
         Me.MaximizeBox = False
         Me.Name = "frmGravitySewer"
-        Me.Text = "CE CALC - Gravity Sewer"
+        Me.Text = "Gravity Sewer"
         Me.ResumeLayout(False)
 
     End Sub

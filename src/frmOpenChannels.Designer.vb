@@ -176,7 +176,7 @@ Partial Class frmOpenChannels
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
         Me.MaximizeBox = False
         Me.Name = "frmOpenChannels"
-        Me.Text = "CE CALC - Open Channels"
+        Me.Text = "Open Channels"
         Me.ResumeLayout(False)
 
     End Sub

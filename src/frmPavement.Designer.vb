@@ -116,7 +116,7 @@ Partial Class frmPavement
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
         Me.MaximizeBox = False
         Me.Name = "frmPavement"
-        Me.Text = "CE CALC - Pavement"
+        Me.Text = "Pavement"
         Me.ResumeLayout(False)
 
     End Sub

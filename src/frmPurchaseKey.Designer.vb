@@ -32,7 +32,7 @@ Partial Class frmPurchaseKey
         Me.lblMessage.Name = "lblMessage"
         Me.lblMessage.Size = New System.Drawing.Size(336, 45)
         Me.lblMessage.TabIndex = 0
-        Me.lblMessage.Text = "Your license will expire soon. Please purchase a license key to keep using CE CALC."
+        Me.lblMessage.Text = "Your license will expire soon. Please purchase a license key to keep using this program."
         '
         'btnClose
         '
@@ -53,7 +53,7 @@ Partial Class frmPurchaseKey
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
         Me.MaximizeBox = False
         Me.Name = "frmPurchaseKey"
-        Me.Text = "CE CALC - Purchase License Key"
+        Me.Text = "Purchase License Key"
         Me.ResumeLayout(False)
 
     End Sub

@@ -44,7 +44,7 @@ Partial Class frmReferences
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
         Me.MaximizeBox = False
         Me.Name = "frmReferences"
-        Me.Text = "CE CALC - References"
+        Me.Text = "References"
         Me.ResumeLayout(False)
 
     End Sub

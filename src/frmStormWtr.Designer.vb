@@ -56,7 +56,7 @@ Partial Class frmStormWtr
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
         Me.MaximizeBox = False
         Me.Name = "frmStormWtr"
-        Me.Text = "CE CALC - Hydrology"
+        Me.Text = "Hydrology"
         Me.ResumeLayout(False)
 
     End Sub

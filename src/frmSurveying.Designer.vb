@@ -80,7 +80,7 @@ Partial Class frmSurveying
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
         Me.MaximizeBox = False
         Me.Name = "frmSurveying"
-        Me.Text = "CE CALC - Surveying/Earthwork"
+        Me.Text = "Surveying/Earthwork"
         Me.ResumeLayout(False)
 
     End Sub

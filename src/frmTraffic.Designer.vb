@@ -56,7 +56,7 @@ Partial Class frmTraffic
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
         Me.MaximizeBox = False
         Me.Name = "frmTraffic"
-        Me.Text = "CE CALC - Traffic/Road Geometry"
+        Me.Text = "Traffic/Road Geometry"
         Me.ResumeLayout(False)
 
     End Sub

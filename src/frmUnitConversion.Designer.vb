@@ -141,7 +141,7 @@ Partial Class frmUnitConversion
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
         Me.MaximizeBox = False
         Me.Name = "frmUnitConversion"
-        Me.Text = "CE CALC - Unit Conversion"
+        Me.Text = "Unit Conversion"
         Me.ResumeLayout(False)
         Me.PerformLayout()
 
