@@ -1,19 +1,12 @@
 Public Class HelperFormTests
 
     Private Function Convert(ByVal category As String, ByVal value As String, ByVal fromUnit As String, ByVal toUnit As String) As String
-        Dim form As New frmUnitConversion
-        form.Show()
-        form.cboCategory.Text = category
-        form.txtbxValue.Text = value
-        form.cboFrom.Text = fromUnit
-        form.cboTo.Text = toUnit
-        form.btnCalculate.PerformClick()
-        Convert = form.lblOutput.Text
-        ' an empty or non-numeric value leaves the result alone
-        form.txtbxValue.Text = "x"
-        form.btnCalculate.PerformClick()
-        Assert.Equal(Convert, form.lblOutput.Text)
-        form.Dispose()
+        Using form As New frmUnitConversion
+            form.Show()
+            FormDriver.Calculate(form, "btnCalculate", "cboCategory=" & category, "txtbxValue=" & value, "cboFrom=" & fromUnit, "cboTo=" & toUnit)
+            FormDriver.AssertBadInputLeavesResult(form, "btnCalculate", "lblOutput", "txtbxValue")
+            Return form.lblOutput.Text
+        End Using
     End Function
 
     <Fact>
