@@ -84,13 +84,11 @@ Public Class frmCulvertSelBox
         'calculate number of box sections
         If blnInputS = True Then
 
-            ' Both values are rounded to whole numbers before the integer division, so for W =
-            ' 25.6 and S = 8 this gives 26 \ 8 = 3. A span that rounds to 0 makes this division
-            ' throw.
-            dblOutputN = CLng(dblOutputW) \ CLng(dblInputS)
+            ' The whole part of W / S, so for W = 25.6 and S = 8 this gives 3.
+            dblOutputN = Math.Floor(dblOutputW / dblInputS)
 
-            ' The remainder uses the unrounded values, here 25.6 Mod 8 = 1.6. Since 1.6 / 8 = 0.2
-            ' is under one half, N stays 3.
+            ' The remainder, here 25.6 Mod 8 = 1.6. Since 1.6 / 8 = 0.2 is under one half, N
+            ' stays 3.
             dblOutputRnd = dblOutputW Mod dblInputS
             If dblOutputRnd / dblInputS >= 0.5 Then
                 dblOutputN = 1 + dblOutputN

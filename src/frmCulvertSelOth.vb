@@ -37,10 +37,8 @@ Public Class frmCulvertSelOth
             dblOutputAR = 0.45 * dblInputQ / (dblOutputHal) ^ 0.5
             lblOutputAR.Text = FormatNumber(dblOutputAR.ToString, 3)
             dblOutputN = dblOutputAR / dblInputA
-            ' CLng rounds AR and A to whole numbers (halves to even) before the integer division,
-            ' so with AR = 10.2 and A = 3 this gives 10 \ 3 = 3. An A below 0.5 rounds to 0 and
-            ' this division throws.
-            dblOutputNrem = CLng(dblOutputAR) \ CLng(dblInputA)
+            ' The whole part of AR / A, so with AR = 10.2 and A = 3 this gives 3.
+            dblOutputNrem = Math.Floor(dblOutputN)
             dblOutputRnd = dblOutputN - dblOutputNrem
             ' N is rounded half up to whole barrels; AR/A = 3.4 with a whole part of 3 gives 3
             ' barrels, and 3.5 gives 4.

@@ -60,7 +60,7 @@ Public Class frmCulvertsICSubmerged
             End If
             'calculate head loss
             dblOutputHW = dblD * dblInputc * (dblQ / (dblA * (dblD ^ 0.5))) ^ 2 + _
-                          dblD * dblInputY - dblD * 0.5 * dblInputS ^ 2
+                          dblD * dblInputY - dblD * 0.5 * dblInputS
 
 
             ' The result is in feet. 0.3048 is the inverse of the 3.280839895 factor above, so a

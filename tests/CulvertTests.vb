@@ -2,13 +2,25 @@ Public Class CulvertTests
 
     <Theory>
     <InlineData("frmCulvertSelRnd", "lblOutputQN", "42.857", "txtbxHWmax=10", "txtbxDmax=6", "txtbxQ=300", "txtbxD=3")>
-    <InlineData("frmCulvertSelBox", "lblOutputW", "8.504", "txtbxHWmax=10", "txtbxDmax=6", "txtbxQ=300")>
-    <InlineData("frmCulvertSelOth", "lblOutputQN", "33.333", "txtbxHWmax=6", "txtbxDmax=4", "txtbxQ=100", "txtbxA=7")>
-    <InlineData("frmCulvertsICSubmerged", "lblOutputHW", "2.400", "txtbxA=10", "txtbxQ=50", "txtbxS=0.01", "txtbxD=2", "txtbxc=0.04", "txtbxY=0.7")>
+    <InlineData("frmCulvertSelOth", "lblOutputQN", "2.000", "txtbxHWmax=3", "txtbxDmax=1.5", "txtbxQ=8", "txtbxA=0.65")>
+    <InlineData("frmCulvertsICSubmerged", "lblOutputHW", "5.159", "txtbxA=12.57", "txtbxQ=100", "txtbxS=0.02", "txtbxD=4", "txtbxc=0.0398", "txtbxY=0.67")>
     <InlineData("frmCulvertsBoxOC", "lblOutputH", "1.166", "txtbxKe=0.5", "txtbxD=4", "txtbxn=0.012", "txtbxL=100", "txtbxQ=100")>
     <InlineData("frmCulvertsArchPipeOC", "lblOutputH", "17.718", "txtbxKe=0.5", "txtbxB=2", "txtbxD=1", "txtbxn=0.02", "txtbxL=100", "txtbxQ=20")>
     Public Sub CalculatesItsDesignQuantity(ByVal form As String, ByVal output As String, ByVal expected As String, ByVal ParamArray inputs() As String)
         Assert.Equal(expected, FormDriver.Result(form, "btnCalc", output, inputs))
+    End Sub
+
+    <Fact>
+    Public Sub BoxBarrelsAreWidthOverSpanRoundedHalfUp()
+        ' W = 0.45 * 410 / 7 ^ 0.5 / 6 = 11.622; W / S = 1.937 gives 2 barrels
+        Dim form As New frmCulvertSelBox
+        FormDriver.Calculate(form, "btnCalc", "txtbxHWmax=10", "txtbxDmax=6", "txtbxQ=410")
+        Assert.Equal("11.622", form.lblOutputW.Text)
+        FormDriver.Calculate(form, "btnCalc2", "txtbxS=6")
+        Assert.Equal({"2", "205.000"}, {form.lblOutputN.Text, form.lblOutputQN.Text})
+        ' a span below one half (metres) gives W / S = 29.06, 29 barrels
+        FormDriver.Calculate(form, "btnCalc2", "txtbxS=0.4")
+        Assert.Equal("29", form.lblOutputN.Text)
     End Sub
 
     <Fact>
