@@ -63,11 +63,10 @@ Public Class frmFloorsFiberConcDefl
             ElseIf dblInputk > 500 Or dblInputk < 25 Then
                 lblOutput.Text = "Invalid k"
             ElseIf dblInputT >= 5 And dblInputT < 5.5 Then
-                ' Rows are tested top to bottom and the first whose condition holds wins. Because
-                ' k is already limited to 25..500, the first comparison in each pair decides the
-                ' row. So this row is reached only at k = 25 exactly, the next covers values above
-                ' 25 up to 50, the next above 50 up to 100, and so on.
-                If dblInputk <= 25 And dblInputk < 50 Then
+                ' Rows are tested top to bottom and the first whose condition holds wins. Each row
+                ' takes k down to its band: this one covers 25 up to 50, the next 50 up to 100,
+                ' and so on, and the last k = 500 exactly.
+                If dblInputk >= 25 And dblInputk < 50 Then
                     ' Loads are matched by exact value. An IntInputL outside the five load values
                     ' matches no branch and leaves dblOutput unchanged.
                     If IntInputL = 25 Then
@@ -83,7 +82,7 @@ Public Class frmFloorsFiberConcDefl
                     ElseIf IntInputL = 120 Then
                         dblOutput = 0.21
                     End If
-                ElseIf dblInputk <= 50 And dblInputk < 100 Then
+                ElseIf dblInputk >= 50 And dblInputk < 100 Then
                     If IntInputL = 25 Then
                         dblOutput = 0.0325
                     ElseIf IntInputL = 50 Then
@@ -95,7 +94,7 @@ Public Class frmFloorsFiberConcDefl
                     ElseIf IntInputL = 120 Then
                         dblOutput = 0.145
                     End If
-                ElseIf dblInputk <= 100 And dblInputk < 200 Then
+                ElseIf dblInputk >= 100 And dblInputk < 200 Then
                     If IntInputL = 25 Then
                         dblOutput = 0.021
                     ElseIf IntInputL = 50 Then
@@ -107,7 +106,7 @@ Public Class frmFloorsFiberConcDefl
                     ElseIf IntInputL = 120 Then
                         dblOutput = 0.1
                     End If
-                ElseIf dblInputk <= 200 And dblInputk < 300 Then
+                ElseIf dblInputk >= 200 And dblInputk < 300 Then
                     If IntInputL = 25 Then
                         dblOutput = 0.015
                     ElseIf IntInputL = 50 Then
@@ -119,7 +118,7 @@ Public Class frmFloorsFiberConcDefl
                     ElseIf IntInputL = 120 Then
                         dblOutput = 0.07
                     End If
-                ElseIf dblInputk <= 300 And dblInputk < 400 Then
+                ElseIf dblInputk >= 300 And dblInputk < 400 Then
                     If IntInputL = 25 Then
                         dblOutput = 0.0125
                     ElseIf IntInputL = 50 Then
@@ -131,7 +130,7 @@ Public Class frmFloorsFiberConcDefl
                     ElseIf IntInputL = 120 Then
                         dblOutput = 0.055
                     End If
-                ElseIf dblInputk <= 400 And dblInputk < 500 Then
+                ElseIf dblInputk >= 400 And dblInputk < 500 Then
                     If IntInputL = 25 Then
                         dblOutput = 0.01
                     ElseIf IntInputL = 50 Then
@@ -158,7 +157,7 @@ Public Class frmFloorsFiberConcDefl
                     End If
                 End If
             ElseIf dblInputT >= 5.5 And dblInputT < 6 Then
-                If dblInputk <= 25 And dblInputk < 50 Then
+                If dblInputk >= 25 And dblInputk < 50 Then
                     If IntInputL = 25 Then
                         dblOutput = 0.04
                     ElseIf IntInputL = 50 Then
@@ -170,7 +169,7 @@ Public Class frmFloorsFiberConcDefl
                     ElseIf IntInputL = 120 Then
                         dblOutput = 0.185
                     End If
-                ElseIf dblInputk <= 50 And dblInputk < 100 Then
+                ElseIf dblInputk >= 50 And dblInputk < 100 Then
                     If IntInputL = 25 Then
                         dblOutput = 0.0275
                     ElseIf IntInputL = 50 Then
@@ -182,7 +181,7 @@ Public Class frmFloorsFiberConcDefl
                     ElseIf IntInputL = 120 Then
                         dblOutput = 0.1275
                     End If
-                ElseIf dblInputk <= 100 And dblInputk < 200 Then
+                ElseIf dblInputk >= 100 And dblInputk < 200 Then
                     If IntInputL = 25 Then
                         dblOutput = 0.0175
                     ElseIf IntInputL = 50 Then
@@ -194,7 +193,7 @@ Public Class frmFloorsFiberConcDefl
                     ElseIf IntInputL = 120 Then
                         dblOutput = 0.0875
                     End If
-                ElseIf dblInputk <= 200 And dblInputk < 300 Then
+                ElseIf dblInputk >= 200 And dblInputk < 300 Then
                     If IntInputL = 25 Then
                         dblOutput = 0.0125
                     ElseIf IntInputL = 50 Then
@@ -206,7 +205,7 @@ Public Class frmFloorsFiberConcDefl
                     ElseIf IntInputL = 120 Then
                         dblOutput = 0.06
                     End If
-                ElseIf dblInputk <= 300 And dblInputk < 400 Then
+                ElseIf dblInputk >= 300 And dblInputk < 400 Then
                     If IntInputL = 25 Then
                         dblOutput = 0.01
                     ElseIf IntInputL = 50 Then
@@ -218,7 +217,7 @@ Public Class frmFloorsFiberConcDefl
                     ElseIf IntInputL = 120 Then
                         dblOutput = 0.0475
                     End If
-                ElseIf dblInputk <= 400 And dblInputk < 500 Then
+                ElseIf dblInputk >= 400 And dblInputk < 500 Then
                     If IntInputL = 25 Then
                         dblOutput = 0.008
                     ElseIf IntInputL = 50 Then
@@ -244,7 +243,7 @@ Public Class frmFloorsFiberConcDefl
                     End If
                 End If
             ElseIf dblInputT >= 6 And dblInputT < 6.5 Then
-                If dblInputk <= 25 And dblInputk < 50 Then
+                If dblInputk >= 25 And dblInputk < 50 Then
                     If IntInputL = 25 Then
                         dblOutput = 0.035
                     ElseIf IntInputL = 50 Then
@@ -256,7 +255,7 @@ Public Class frmFloorsFiberConcDefl
                     ElseIf IntInputL = 120 Then
                         dblOutput = 0.16
                     End If
-                ElseIf dblInputk <= 50 And dblInputk < 100 Then
+                ElseIf dblInputk >= 50 And dblInputk < 100 Then
                     If IntInputL = 25 Then
                         dblOutput = 0.0225
                     ElseIf IntInputL = 50 Then
@@ -268,7 +267,7 @@ Public Class frmFloorsFiberConcDefl
                     ElseIf IntInputL = 120 Then
                         dblOutput = 0.1125
                     End If
-                ElseIf dblInputk <= 100 And dblInputk < 200 Then
+                ElseIf dblInputk >= 100 And dblInputk < 200 Then
                     If IntInputL = 25 Then
                         dblOutput = 0.0175
                     ElseIf IntInputL = 50 Then
@@ -280,12 +279,12 @@ Public Class frmFloorsFiberConcDefl
                     ElseIf IntInputL = 120 Then
                         dblOutput = 0.0775
                     End If
-                ElseIf dblInputk <= 200 And dblInputk < 300 Then
+                ElseIf dblInputk >= 200 And dblInputk < 300 Then
                     If IntInputL = 25 Then
                         dblOutput = 0.01
                     ElseIf IntInputL = 50 Then
-                        ' Example: T = 6 in, k = 150 pci and a 50 kip load fall in the 6 to 6.5
-                        ' band and the row above 100 up to 200 pci, giving 0.0225 in.
+                        ' Example: T = 6 in, k = 250 pci and a 50 kip load fall in the 6 to 6.5
+                        ' band and the row from 200 up to 300 pci, giving 0.0225 in.
                         dblOutput = 0.0225
                     ElseIf IntInputL = 75 Then
                         dblOutput = 0.0325
@@ -294,7 +293,7 @@ Public Class frmFloorsFiberConcDefl
                     ElseIf IntInputL = 120 Then
                         dblOutput = 0.0525
                     End If
-                ElseIf dblInputk <= 300 And dblInputk < 400 Then
+                ElseIf dblInputk >= 300 And dblInputk < 400 Then
                     If IntInputL = 25 Then
                         dblOutput = 0.009
                     ElseIf IntInputL = 50 Then
@@ -306,7 +305,7 @@ Public Class frmFloorsFiberConcDefl
                     ElseIf IntInputL = 120 Then
                         dblOutput = 0.0425
                     End If
-                ElseIf dblInputk <= 400 And dblInputk < 500 Then
+                ElseIf dblInputk >= 400 And dblInputk < 500 Then
                     If IntInputL = 25 Then
                         dblOutput = 0.0075
                     ElseIf IntInputL = 50 Then
@@ -332,7 +331,7 @@ Public Class frmFloorsFiberConcDefl
                     End If
                 End If
             ElseIf dblInputT >= 6.5 And dblInputT < 7 Then
-                If dblInputk <= 25 And dblInputk < 50 Then
+                If dblInputk >= 25 And dblInputk < 50 Then
                     If IntInputL = 25 Then
                         dblOutput = 0.031
                     ElseIf IntInputL = 50 Then
@@ -344,7 +343,7 @@ Public Class frmFloorsFiberConcDefl
                     ElseIf IntInputL = 120 Then
                         dblOutput = 0.145
                     End If
-                ElseIf dblInputk <= 50 And dblInputk < 100 Then
+                ElseIf dblInputk >= 50 And dblInputk < 100 Then
                     If IntInputL = 25 Then
                         dblOutput = 0.021
                     ElseIf IntInputL = 50 Then
@@ -356,7 +355,7 @@ Public Class frmFloorsFiberConcDefl
                     ElseIf IntInputL = 120 Then
                         dblOutput = 0.1
                     End If
-                ElseIf dblInputk <= 100 And dblInputk < 200 Then
+                ElseIf dblInputk >= 100 And dblInputk < 200 Then
                     If IntInputL = 25 Then
                         dblOutput = 0.015
                     ElseIf IntInputL = 50 Then
@@ -368,7 +367,7 @@ Public Class frmFloorsFiberConcDefl
                     ElseIf IntInputL = 120 Then
                         dblOutput = 0.068
                     End If
-                ElseIf dblInputk <= 200 And dblInputk < 300 Then
+                ElseIf dblInputk >= 200 And dblInputk < 300 Then
                     If IntInputL = 25 Then
                         dblOutput = 0.009
                     ElseIf IntInputL = 50 Then
@@ -380,7 +379,7 @@ Public Class frmFloorsFiberConcDefl
                     ElseIf IntInputL = 120 Then
                         dblOutput = 0.0475
                     End If
-                ElseIf dblInputk <= 300 And dblInputk < 400 Then
+                ElseIf dblInputk >= 300 And dblInputk < 400 Then
                     If IntInputL = 25 Then
                         dblOutput = 0.008
                     ElseIf IntInputL = 50 Then
@@ -392,7 +391,7 @@ Public Class frmFloorsFiberConcDefl
                     ElseIf IntInputL = 120 Then
                         dblOutput = 0.038
                     End If
-                ElseIf dblInputk <= 400 And dblInputk < 500 Then
+                ElseIf dblInputk >= 400 And dblInputk < 500 Then
                     If IntInputL = 25 Then
                         dblOutput = 0.006
                     ElseIf IntInputL = 50 Then
@@ -418,7 +417,7 @@ Public Class frmFloorsFiberConcDefl
                     End If
                 End If
             ElseIf dblInputT >= 7 And dblInputT < 7.5 Then
-                If dblInputk <= 25 And dblInputk < 50 Then
+                If dblInputk >= 25 And dblInputk < 50 Then
                     If IntInputL = 25 Then
                         dblOutput = 0.029
                     ElseIf IntInputL = 50 Then
@@ -430,7 +429,7 @@ Public Class frmFloorsFiberConcDefl
                     ElseIf IntInputL = 120 Then
                         dblOutput = 0.132
                     End If
-                ElseIf dblInputk <= 50 And dblInputk < 100 Then
+                ElseIf dblInputk >= 50 And dblInputk < 100 Then
                     If IntInputL = 25 Then
                         dblOutput = 0.018
                     ElseIf IntInputL = 50 Then
@@ -442,7 +441,7 @@ Public Class frmFloorsFiberConcDefl
                     ElseIf IntInputL = 120 Then
                         dblOutput = 0.088
                     End If
-                ElseIf dblInputk <= 100 And dblInputk < 200 Then
+                ElseIf dblInputk >= 100 And dblInputk < 200 Then
                     If IntInputL = 25 Then
                         dblOutput = 0.0125
                     ElseIf IntInputL = 50 Then
@@ -454,7 +453,7 @@ Public Class frmFloorsFiberConcDefl
                     ElseIf IntInputL = 120 Then
                         dblOutput = 0.062
                     End If
-                ElseIf dblInputk <= 200 And dblInputk < 300 Then
+                ElseIf dblInputk >= 200 And dblInputk < 300 Then
                     If IntInputL = 25 Then
                         dblOutput = 0.009
                     ElseIf IntInputL = 50 Then
@@ -466,7 +465,7 @@ Public Class frmFloorsFiberConcDefl
                     ElseIf IntInputL = 120 Then
                         dblOutput = 0.042
                     End If
-                ElseIf dblInputk <= 300 And dblInputk < 400 Then
+                ElseIf dblInputk >= 300 And dblInputk < 400 Then
                     If IntInputL = 25 Then
                         dblOutput = 0.007
                     ElseIf IntInputL = 50 Then
@@ -478,7 +477,7 @@ Public Class frmFloorsFiberConcDefl
                     ElseIf IntInputL = 120 Then
                         dblOutput = 0.033
                     End If
-                ElseIf dblInputk <= 400 And dblInputk < 500 Then
+                ElseIf dblInputk >= 400 And dblInputk < 500 Then
                     If IntInputL = 25 Then
                         dblOutput = 0.006
                     ElseIf IntInputL = 50 Then
@@ -504,7 +503,7 @@ Public Class frmFloorsFiberConcDefl
                     End If
                 End If
             ElseIf dblInputT >= 7.5 And dblInputT < 8 Then
-                If dblInputk <= 25 And dblInputk < 50 Then
+                If dblInputk >= 25 And dblInputk < 50 Then
                     If IntInputL = 25 Then
                         dblOutput = 0.025
                     ElseIf IntInputL = 50 Then
@@ -516,7 +515,7 @@ Public Class frmFloorsFiberConcDefl
                     ElseIf IntInputL = 120 Then
                         dblOutput = 0.117
                     End If
-                ElseIf dblInputk <= 50 And dblInputk < 100 Then
+                ElseIf dblInputk >= 50 And dblInputk < 100 Then
                     If IntInputL = 25 Then
                         dblOutput = 0.018
                     ElseIf IntInputL = 50 Then
@@ -528,7 +527,7 @@ Public Class frmFloorsFiberConcDefl
                     ElseIf IntInputL = 120 Then
                         dblOutput = 0.082
                     End If
-                ElseIf dblInputk <= 100 And dblInputk < 200 Then
+                ElseIf dblInputk >= 100 And dblInputk < 200 Then
                     If IntInputL = 25 Then
                         dblOutput = 0.012
                     ElseIf IntInputL = 50 Then
@@ -540,7 +539,7 @@ Public Class frmFloorsFiberConcDefl
                     ElseIf IntInputL = 120 Then
                         dblOutput = 0.056
                     End If
-                ElseIf dblInputk <= 200 And dblInputk < 300 Then
+                ElseIf dblInputk >= 200 And dblInputk < 300 Then
                     If IntInputL = 25 Then
                         dblOutput = 0.008
                     ElseIf IntInputL = 50 Then
@@ -552,7 +551,7 @@ Public Class frmFloorsFiberConcDefl
                     ElseIf IntInputL = 120 Then
                         dblOutput = 0.04
                     End If
-                ElseIf dblInputk <= 300 And dblInputk < 400 Then
+                ElseIf dblInputk >= 300 And dblInputk < 400 Then
                     If IntInputL = 25 Then
                         dblOutput = 0.007
                     ElseIf IntInputL = 50 Then
@@ -564,7 +563,7 @@ Public Class frmFloorsFiberConcDefl
                     ElseIf IntInputL = 120 Then
                         dblOutput = 0.033
                     End If
-                ElseIf dblInputk <= 400 And dblInputk < 500 Then
+                ElseIf dblInputk >= 400 And dblInputk < 500 Then
                     If IntInputL = 25 Then
                         dblOutput = 0.006
                     ElseIf IntInputL = 50 Then
@@ -590,7 +589,7 @@ Public Class frmFloorsFiberConcDefl
                     End If
                 End If
             ElseIf dblInputT >= 8 And dblInputT < 8.5 Then
-                If dblInputk <= 25 And dblInputk < 50 Then
+                If dblInputk >= 25 And dblInputk < 50 Then
                     If IntInputL = 25 Then
                         dblOutput = 0.022
                     ElseIf IntInputL = 50 Then
@@ -602,7 +601,7 @@ Public Class frmFloorsFiberConcDefl
                     ElseIf IntInputL = 120 Then
                         dblOutput = 0.106
                     End If
-                ElseIf dblInputk <= 50 And dblInputk < 100 Then
+                ElseIf dblInputk >= 50 And dblInputk < 100 Then
                     If IntInputL = 25 Then
                         dblOutput = 0.017
                     ElseIf IntInputL = 50 Then
@@ -614,7 +613,7 @@ Public Class frmFloorsFiberConcDefl
                     ElseIf IntInputL = 120 Then
                         dblOutput = 0.076
                     End If
-                ElseIf dblInputk <= 100 And dblInputk < 200 Then
+                ElseIf dblInputk >= 100 And dblInputk < 200 Then
                     If IntInputL = 25 Then
                         dblOutput = 0.01
                     ElseIf IntInputL = 50 Then
@@ -626,7 +625,7 @@ Public Class frmFloorsFiberConcDefl
                     ElseIf IntInputL = 120 Then
                         dblOutput = 0.05
                     End If
-                ElseIf dblInputk <= 200 And dblInputk < 300 Then
+                ElseIf dblInputk >= 200 And dblInputk < 300 Then
                     If IntInputL = 25 Then
                         dblOutput = 0.007
                     ElseIf IntInputL = 50 Then
@@ -638,7 +637,7 @@ Public Class frmFloorsFiberConcDefl
                     ElseIf IntInputL = 120 Then
                         dblOutput = 0.035
                     End If
-                ElseIf dblInputk <= 300 And dblInputk < 400 Then
+                ElseIf dblInputk >= 300 And dblInputk < 400 Then
                     If IntInputL = 25 Then
                         dblOutput = 0.005
                     ElseIf IntInputL = 50 Then
@@ -650,7 +649,7 @@ Public Class frmFloorsFiberConcDefl
                     ElseIf IntInputL = 120 Then
                         dblOutput = 0.029
                     End If
-                ElseIf dblInputk <= 400 And dblInputk < 500 Then
+                ElseIf dblInputk >= 400 And dblInputk < 500 Then
                     If IntInputL = 25 Then
                         dblOutput = 0.004
                     ElseIf IntInputL = 50 Then
@@ -676,7 +675,7 @@ Public Class frmFloorsFiberConcDefl
                     End If
                 End If
             ElseIf dblInputT >= 8.5 And dblInputT < 9 Then
-                If dblInputk <= 25 And dblInputk < 50 Then
+                If dblInputk >= 25 And dblInputk < 50 Then
                     If IntInputL = 25 Then
                         dblOutput = 0.021
                     ElseIf IntInputL = 50 Then
@@ -688,7 +687,7 @@ Public Class frmFloorsFiberConcDefl
                     ElseIf IntInputL = 120 Then
                         dblOutput = 0.097
                     End If
-                ElseIf dblInputk <= 50 And dblInputk < 100 Then
+                ElseIf dblInputk >= 50 And dblInputk < 100 Then
                     If IntInputL = 25 Then
                         dblOutput = 0.014
                     ElseIf IntInputL = 50 Then
@@ -700,7 +699,7 @@ Public Class frmFloorsFiberConcDefl
                     ElseIf IntInputL = 120 Then
                         dblOutput = 0.069
                     End If
-                ElseIf dblInputk <= 100 And dblInputk < 200 Then
+                ElseIf dblInputk >= 100 And dblInputk < 200 Then
                     If IntInputL = 25 Then
                         dblOutput = 0.01
                     ElseIf IntInputL = 50 Then
@@ -712,7 +711,7 @@ Public Class frmFloorsFiberConcDefl
                     ElseIf IntInputL = 120 Then
                         dblOutput = 0.048
                     End If
-                ElseIf dblInputk <= 200 And dblInputk < 300 Then
+                ElseIf dblInputk >= 200 And dblInputk < 300 Then
                     If IntInputL = 25 Then
                         dblOutput = 0.007
                     ElseIf IntInputL = 50 Then
@@ -724,7 +723,7 @@ Public Class frmFloorsFiberConcDefl
                     ElseIf IntInputL = 120 Then
                         dblOutput = 0.034
                     End If
-                ElseIf dblInputk <= 300 And dblInputk < 400 Then
+                ElseIf dblInputk >= 300 And dblInputk < 400 Then
                     If IntInputL = 25 Then
                         dblOutput = 0.006
                     ElseIf IntInputL = 50 Then
@@ -736,7 +735,7 @@ Public Class frmFloorsFiberConcDefl
                     ElseIf IntInputL = 120 Then
                         dblOutput = 0.028
                     End If
-                ElseIf dblInputk <= 400 And dblInputk < 500 Then
+                ElseIf dblInputk >= 400 And dblInputk < 500 Then
                     If IntInputL = 25 Then
                         dblOutput = 0.005
                     ElseIf IntInputL = 50 Then
@@ -762,7 +761,7 @@ Public Class frmFloorsFiberConcDefl
                     End If
                 End If
             ElseIf dblInputT >= 9 And dblInputT < 9.5 Then
-                If dblInputk <= 25 And dblInputk < 50 Then
+                If dblInputk >= 25 And dblInputk < 50 Then
                     If IntInputL = 25 Then
                         dblOutput = 0.019
                     ElseIf IntInputL = 50 Then
@@ -774,7 +773,7 @@ Public Class frmFloorsFiberConcDefl
                     ElseIf IntInputL = 120 Then
                         dblOutput = 0.088
                     End If
-                ElseIf dblInputk <= 50 And dblInputk < 100 Then
+                ElseIf dblInputk >= 50 And dblInputk < 100 Then
                     If IntInputL = 25 Then
                         dblOutput = 0.0125
                     ElseIf IntInputL = 50 Then
@@ -786,7 +785,7 @@ Public Class frmFloorsFiberConcDefl
                     ElseIf IntInputL = 120 Then
                         dblOutput = 0.0625
                     End If
-                ElseIf dblInputk <= 100 And dblInputk < 200 Then
+                ElseIf dblInputk >= 100 And dblInputk < 200 Then
                     If IntInputL = 25 Then
                         dblOutput = 0.009
                     ElseIf IntInputL = 50 Then
@@ -798,7 +797,7 @@ Public Class frmFloorsFiberConcDefl
                     ElseIf IntInputL = 120 Then
                         dblOutput = 0.045
                     End If
-                ElseIf dblInputk <= 200 And dblInputk < 300 Then
+                ElseIf dblInputk >= 200 And dblInputk < 300 Then
                     If IntInputL = 25 Then
                         dblOutput = 0.0075
                     ElseIf IntInputL = 50 Then
@@ -810,7 +809,7 @@ Public Class frmFloorsFiberConcDefl
                     ElseIf IntInputL = 120 Then
                         dblOutput = 0.034
                     End If
-                ElseIf dblInputk <= 300 And dblInputk < 400 Then
+                ElseIf dblInputk >= 300 And dblInputk < 400 Then
                     If IntInputL = 25 Then
                         dblOutput = 0.006
                     ElseIf IntInputL = 50 Then
@@ -822,7 +821,7 @@ Public Class frmFloorsFiberConcDefl
                     ElseIf IntInputL = 120 Then
                         dblOutput = 0.028
                     End If
-                ElseIf dblInputk <= 400 And dblInputk < 500 Then
+                ElseIf dblInputk >= 400 And dblInputk < 500 Then
                     If IntInputL = 25 Then
                         dblOutput = 0.004
                     ElseIf IntInputL = 50 Then
@@ -848,7 +847,7 @@ Public Class frmFloorsFiberConcDefl
                     End If
                 End If
             ElseIf dblInputT >= 9.5 And dblInputT < 10 Then
-                If dblInputk <= 25 And dblInputk < 50 Then
+                If dblInputk >= 25 And dblInputk < 50 Then
                     If IntInputL = 25 Then
                         dblOutput = 0.018
                     ElseIf IntInputL = 50 Then
@@ -860,7 +859,7 @@ Public Class frmFloorsFiberConcDefl
                     ElseIf IntInputL = 120 Then
                         dblOutput = 0.082
                     End If
-                ElseIf dblInputk <= 50 And dblInputk < 100 Then
+                ElseIf dblInputk >= 50 And dblInputk < 100 Then
                     If IntInputL = 25 Then
                         dblOutput = 0.0125
                     ElseIf IntInputL = 50 Then
@@ -872,7 +871,7 @@ Public Class frmFloorsFiberConcDefl
                     ElseIf IntInputL = 120 Then
                         dblOutput = 0.059
                     End If
-                ElseIf dblInputk <= 100 And dblInputk < 200 Then
+                ElseIf dblInputk >= 100 And dblInputk < 200 Then
                     If IntInputL = 25 Then
                         dblOutput = 0.009
                     ElseIf IntInputL = 50 Then
@@ -884,7 +883,7 @@ Public Class frmFloorsFiberConcDefl
                     ElseIf IntInputL = 120 Then
                         dblOutput = 0.042
                     End If
-                ElseIf dblInputk <= 200 And dblInputk < 300 Then
+                ElseIf dblInputk >= 200 And dblInputk < 300 Then
                     If IntInputL = 25 Then
                         dblOutput = 0.005
                     ElseIf IntInputL = 50 Then
@@ -896,7 +895,7 @@ Public Class frmFloorsFiberConcDefl
                     ElseIf IntInputL = 120 Then
                         dblOutput = 0.028
                     End If
-                ElseIf dblInputk <= 300 And dblInputk < 400 Then
+                ElseIf dblInputk >= 300 And dblInputk < 400 Then
                     If IntInputL = 25 Then
                         dblOutput = 0.004
                     ElseIf IntInputL = 50 Then
@@ -908,7 +907,7 @@ Public Class frmFloorsFiberConcDefl
                     ElseIf IntInputL = 120 Then
                         dblOutput = 0.025
                     End If
-                ElseIf dblInputk <= 400 And dblInputk < 500 Then
+                ElseIf dblInputk >= 400 And dblInputk < 500 Then
                     If IntInputL = 25 Then
                         dblOutput = 0.003
                     ElseIf IntInputL = 50 Then
@@ -936,7 +935,7 @@ Public Class frmFloorsFiberConcDefl
             ElseIf dblInputT >= 10 And dblInputT < 10.5 Then
                 ' This band is reached only at T = 10 exactly, because larger T is rejected by the
                 ' first test.
-                If dblInputk <= 25 And dblInputk < 50 Then
+                If dblInputk >= 25 And dblInputk < 50 Then
                     If IntInputL = 25 Then
                         dblOutput = 0.017
                     ElseIf IntInputL = 50 Then
@@ -948,7 +947,7 @@ Public Class frmFloorsFiberConcDefl
                     ElseIf IntInputL = 120 Then
                         dblOutput = 0.078
                     End If
-                ElseIf dblInputk <= 50 And dblInputk < 100 Then
+                ElseIf dblInputk >= 50 And dblInputk < 100 Then
                     If IntInputL = 25 Then
                         dblOutput = 0.012
                     ElseIf IntInputL = 50 Then
@@ -960,7 +959,7 @@ Public Class frmFloorsFiberConcDefl
                     ElseIf IntInputL = 120 Then
                         dblOutput = 0.055
                     End If
-                ElseIf dblInputk <= 100 And dblInputk < 200 Then
+                ElseIf dblInputk >= 100 And dblInputk < 200 Then
                     If IntInputL = 25 Then
                         dblOutput = 0.007
                     ElseIf IntInputL = 50 Then
@@ -972,7 +971,7 @@ Public Class frmFloorsFiberConcDefl
                     ElseIf IntInputL = 120 Then
                         dblOutput = 0.036
                     End If
-                ElseIf dblInputk <= 200 And dblInputk < 300 Then
+                ElseIf dblInputk >= 200 And dblInputk < 300 Then
                     If IntInputL = 25 Then
                         dblOutput = 0.005
                     ElseIf IntInputL = 50 Then
@@ -984,7 +983,7 @@ Public Class frmFloorsFiberConcDefl
                     ElseIf IntInputL = 120 Then
                         dblOutput = 0.025
                     End If
-                ElseIf dblInputk <= 300 And dblInputk < 400 Then
+                ElseIf dblInputk >= 300 And dblInputk < 400 Then
                     If IntInputL = 25 Then
                         dblOutput = 0.003
                     ElseIf IntInputL = 50 Then
@@ -996,7 +995,7 @@ Public Class frmFloorsFiberConcDefl
                     ElseIf IntInputL = 120 Then
                         dblOutput = 0.019
                     End If
-                ElseIf dblInputk <= 400 And dblInputk < 500 Then
+                ElseIf dblInputk >= 400 And dblInputk < 500 Then
                     If IntInputL = 25 Then
                         dblOutput = 0.002
                     ElseIf IntInputL = 50 Then

@@ -9,17 +9,17 @@ Public Class FloorTests
     End Sub
 
     <Fact>
-    Public Sub FiberDeflectionConvertsOnlyWhatIsShown()
-        ' 130 mm = 5.12 in, 27 MPa/m = 100 pci, 25 kips: 0.021 in = 0.533 mm
+    Public Sub FiberDeflectionReadsTheRowThatTAndKFallIn()
+        ' 200 mm = 7.87 in, 40 MPa/m = 148 pci, 75 kips: the 7.5 in, 100 pci row, 0.035 in = 0.889 mm
         Dim form As New frmFloorsFiberConcDefl
         form.cbxMetric.Checked = True
-        form.rbtn25.Checked = True
-        FormDriver.Calculate(form, "btnCalculate", "txtbxT=130", "txtbxk=27")
-        Assert.Equal("0.533", form.lblOutput.Text)
-        ' 121.5 MPa/m = 450 pci falls in no table row: the previous result is shown again
-        FormDriver.Calculate(form, "btnCalculate", "txtbxk=121.5")
-        FormDriver.Click(form.btnCalculate)
-        Assert.Equal("0.533", form.lblOutput.Text)
+        form.rbtn75.Checked = True
+        FormDriver.Calculate(form, "btnCalculate", "txtbxT=200", "txtbxk=40")
+        Assert.Equal("0.889", form.lblOutput.Text)
+        ' 450 pci is read on the 400 pci row
+        form.cbxMetric.Checked = False
+        FormDriver.Calculate(form, "btnCalculate", "txtbxT=8", "txtbxk=450")
+        Assert.Equal("0.015", form.lblOutput.Text)
         FormDriver.AssertBadInputLeavesResult(form, "btnCalculate", "lblOutput", "txtbxT")
     End Sub
 
