@@ -170,7 +170,7 @@ Partial Class frmPavementFlex
         Me.Label11.Name = "Label11"
         Me.Label11.Size = New System.Drawing.Size(312, 13)
         Me.Label11.TabIndex = 354
-        Me.Label11.Text = "+log10(dPSI/2.7)/(0.4+1094/(SN+1)^5.19)+(2.32log10MR)-7.87)"
+        Me.Label11.Text = "+log10(dPSI/2.7)/(0.4+1094/(SN+1)^5.19)+(2.32log10MR)-8.27)"
         '
         'Label10
         '

@@ -59,7 +59,7 @@ Public Class frmPavementFlex
             End If
 
             'Perform calculation for AASHTO equation with solution for ESAL
-            dblOutputESAL = 10 ^ (((dblInputZR * dblInputSo) + (9.36 * (Math.Log10(dblInputSN + 1))) + (Math.Log10(dblInputdPSI / 2.7) / (0.4 + (1094 / ((dblInputSN + 1) ^ 5.19))))) + ((2.32 * Math.Log10(dblMR)) - 7.87))
+            dblOutputESAL = 10 ^ (((dblInputZR * dblInputSo) + (9.36 * (Math.Log10(dblInputSN + 1))) + (Math.Log10(dblInputdPSI / 2.7) / (0.4 + (1094 / ((dblInputSN + 1) ^ 5.19))))) + ((2.32 * Math.Log10(dblMR)) - 8.27))
             ' An MR or dPSI of zero drives a log to negative infinity, which gives an ESAL of 0. A
             ' negative MR, dPSI or SN+1 gives NaN, and since no comparison with NaN is true, the
             ' design then reads "Invalid Design".

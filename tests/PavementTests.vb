@@ -1,7 +1,7 @@
 Public Class PavementTests
 
     <Theory>
-    <InlineData("frmPavementFlex", "lblOutput", "2,068,226.56", "txtbxZR=-1.645", "txtbxSo=0.45", "txtbxSN=4", "txtbxdPSI=2", "txtbxMR=5000", "txtbxESALr=1000000")>
+    <InlineData("frmPavementFlex", "lblOutput", "5,178,378.14", "txtbxZR=-1.645", "txtbxSo=0.35", "txtbxSN=5", "txtbxdPSI=1.9", "txtbxMR=5000", "txtbxESALr=1000000")>
     <InlineData("frmPavementRigid", "lblOutput", "6,538,188.14", "txtbxZR=-1.645", "txtbxSo=0.35", "txtbxpt=2.5", "txtbxdPSI=2", "txtbxSc=650", "txtbxCd=1", "txtbxJ=3.2", "txtbxEc=4000000", "txtbxk=100", "txtbxD=10", "txtbxESALr=1000000")>
     <InlineData("frmPavementAs", "lblOutput", "0.10", "txtbxF=1.5", "txtbxL=40", "txtbxw=150", "txtbxFs=43000")>
     <InlineData("frmPavementESAL", "lblOutput", "16,000.00", "txtbxESALn=1000", "txtbxn=36")>
