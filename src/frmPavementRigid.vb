@@ -205,6 +205,7 @@ Public Class frmPavementRigid
             writer.WriteLine(txtbxpt.Text)
             writer.WriteLine(txtbxdPSI.Text)
             writer.WriteLine(txtbxSc.Text)
+            writer.WriteLine(txtbxCd.Text)
             writer.WriteLine(txtbxJ.Text)
             writer.WriteLine(txtbxEc.Text)
             writer.WriteLine(txtbxk.Text)
@@ -247,6 +248,7 @@ Public Class frmPavementRigid
             txtbxpt.Text = reader.ReadLine
             txtbxdPSI.Text = reader.ReadLine
             txtbxSc.Text = reader.ReadLine
+            txtbxCd.Text = reader.ReadLine
             txtbxJ.Text = reader.ReadLine
             txtbxEc.Text = reader.ReadLine
             txtbxk.Text = reader.ReadLine
@@ -297,6 +299,7 @@ Public Class frmPavementRigid
         txtbxpt.Text = ""
         txtbxdPSI.Text = ""
         txtbxSc.Text = ""
+        txtbxCd.Text = ""
         txtbxJ.Text = ""
         txtbxEc.Text = ""
         txtbxk.Text = ""
