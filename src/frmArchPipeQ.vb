@@ -35,7 +35,7 @@ Public Class frmArchPipeQ
     End Sub
 
     ''' <summary>
-    ''' Does nothing unless D, B, S and n all parse, so earlier output stays on screen.
+    ''' Does nothing unless D, B, S and n all parse and a flow state is selected, so earlier output stays on screen.
     ''' </summary>
     Private Sub btnCalculate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCalculate.Click
         'If input variables are numbers, proceed with the calculations
@@ -65,6 +65,8 @@ Public Class frmArchPipeQ
             ElseIf rbtnHalf.Checked = True Then  'Flowing 1/2 Full
                 dblInputR = 0.312 * (Me.dblInputD / 12)
                 dblInputA = 0.451 * ((Me.dblInputD / 12) * (Me.dblInputB / 12))
+            Else
+                Exit Sub
             End If
 
             'Output flow Q
