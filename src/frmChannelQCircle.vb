@@ -54,6 +54,10 @@ Public Class frmChannelQCircle
     Private Sub btnCalculate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCalculate.Click
         'Perform Calculations
         If blnInputw And blnInputd And blnInputn And blnInputS Then 'Calculate only if inputs are all initialized
+            If dblInputd < 0 Or dblInputd > dblInputw Then
+                MessageBox.Show("Depth must lie between 0 and the pipe diameter.")
+                Exit Sub
+            End If
             If cbxMetric.Checked Then
                 ' input is metric - convert to English units for calculation
                 dblInputw = dblInputw * 3.28083989
