@@ -74,9 +74,9 @@ Public Class frmChannelQTrapezoid
                 dblInputw = dblInputw * 3.28083989
                 dblInputd = dblInputd * 3.280839895
             End If
-            ' If neither slope is above zero, nothing is computed and the outputs keep their
-            ' previous text.
-            If dblInputs1 > 0 Or dblInputs2 > 0 Then
+            ' If neither slope is above zero and they are not both zero (two vertical sides),
+            ' nothing is computed and the outputs keep their previous text.
+            If dblInputs1 > 0 Or dblInputs2 > 0 Or (dblInputs1 = 0 And dblInputs2 = 0) Then
                 If dblInputs1 > 0 Then
                     ' The slope is rise/run, so the horizontal run of this side at depth d is
                     ' d/s1. For example, d = 2 and s1 = 0.5 give w1 = 4.
