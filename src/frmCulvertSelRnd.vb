@@ -60,11 +60,11 @@ Public Class frmCulvertSelRnd
             If dblOutputRnd >= 0.5 Then
                 dblOutputN = dblOutputNrem + 1
             Else
-                dblOutputN = dblOutputNrem
+                dblOutputN = Math.Max(dblOutputNrem, 1)
             End If
             ' N is a whole number here but is shown with two decimals.
             lblOutputN.Text = FormatNumber(dblOutputN.ToString, 2)
-            ' If N rounds down to 0, this Double division gives Infinity or NaN instead of
+            ' N is at least 1 here. If N is NaN, this Double division gives NaN instead of
             ' throwing.
             dblOutputQN = dblInputQ / dblOutputN                        'Discharge per Barrel (QN) = Q/N
             lblOutputQN.Text = FormatNumber(dblOutputQN.ToString, 3)
