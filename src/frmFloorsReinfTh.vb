@@ -50,7 +50,7 @@ Public Class frmFloorsReinfTh
             End If
 
             'Trap for out of range thicknesses
-            If dblh > 13 Or dblh < 7 Then
+            If dblh > 13 Or dblh < 7 Or (btnTwo.Checked = True And dblh < 8) Then
                 ' This check runs last, so it replaces any result for thicknesses outside 7 to 13
                 ' inches whichever button is chosen.
                 lblOutput.Text = "h value out of range"
