@@ -25,6 +25,9 @@ Public Class frmMHBendCurved
         ' Both flags must be true, so empty or non-numeric input leaves the outputs unchanged.
         If blnInputV1 = True And blnInputAngleD = True Then
             Dim dblV1 As Double = dblInputV1
+            dblOutputK = 0
+            dblOutputH = 0
+            lblOutputK.Text = ""
             ' K depends only on the angle, so only velocity is converted in and head converted
             ' out; the formulas always run in English units.
             If cbxMetric.Checked = True Then
