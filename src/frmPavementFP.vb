@@ -268,6 +268,7 @@ Public Class frmPavementFP
                 objWriter.WriteLine("English")
             End If
 
+            strInputrbtn = ""
             If rbtn5per100.Checked = True Then
                 strInputrbtn = "5per100"
             End If
