@@ -82,6 +82,11 @@ Public Class frmPavementFPT
                 dblOutputb = dblOutputb * 25.4
                 dblOutputs = dblOutputs * 25.4
             End If
+        Else
+            lblOutputc.Text = ""
+            lblOutputb.Text = ""
+            lblOutputs.Text = ""
+            Exit Sub
         End If
 
         ' Results are always shown rounded to 2 decimals, and this rounded text is what Save
