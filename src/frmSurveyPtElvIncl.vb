@@ -155,27 +155,30 @@ Public Class frmSurveyPtElvIncl
             ' The file is 15 lines in a fixed order, written over any existing file. The Open
             ' handler reads the same order, so both must change together.
             Dim oWrite As New System.IO.StreamWriter(dlgSave.FileName, False)
-            oWrite.WriteLine(txtbxTitle.Text)
-            ' cbxMetric is only stored here; the calculation does not read it.
-            If cbxMetric.Checked = True Then
-                oWrite.WriteLine("Metric")
-            Else
-                oWrite.WriteLine("English")
-            End If
-            oWrite.WriteLine(txtbxHI.Text)
-            oWrite.WriteLine(txtbxC.Text)
-            oWrite.WriteLine(txtbxK.Text)
-            oWrite.WriteLine(txtbxPt1.Text)
-            oWrite.WriteLine(txtbxPt1R2.Text)
-            oWrite.WriteLine(txtbxPt1R1.Text)
-            oWrite.WriteLine(txtbxAngle1.Text)
-            oWrite.WriteLine(txtbxPt2.Text)
-            oWrite.WriteLine(txtbxPt2R2.Text)
-            oWrite.WriteLine(txtbxPt2R1.Text)
-            oWrite.WriteLine(txtbxAngle2.Text)
-            oWrite.WriteLine(lblOutput1.Text)
-            oWrite.WriteLine(lblOutput2.Text)
-            oWrite.Close()
+            Try
+                oWrite.WriteLine(txtbxTitle.Text)
+                ' cbxMetric is only stored here; the calculation does not read it.
+                If cbxMetric.Checked = True Then
+                    oWrite.WriteLine("Metric")
+                Else
+                    oWrite.WriteLine("English")
+                End If
+                oWrite.WriteLine(txtbxHI.Text)
+                oWrite.WriteLine(txtbxC.Text)
+                oWrite.WriteLine(txtbxK.Text)
+                oWrite.WriteLine(txtbxPt1.Text)
+                oWrite.WriteLine(txtbxPt1R2.Text)
+                oWrite.WriteLine(txtbxPt1R1.Text)
+                oWrite.WriteLine(txtbxAngle1.Text)
+                oWrite.WriteLine(txtbxPt2.Text)
+                oWrite.WriteLine(txtbxPt2R2.Text)
+                oWrite.WriteLine(txtbxPt2R1.Text)
+                oWrite.WriteLine(txtbxAngle2.Text)
+                oWrite.WriteLine(lblOutput1.Text)
+                oWrite.WriteLine(lblOutput2.Text)
+            Finally
+                oWrite.Close()
+            End Try
         End If
     End Sub
 
