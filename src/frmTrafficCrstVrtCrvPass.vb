@@ -51,10 +51,6 @@ Public Class frmTrafficCrstVrtCrvPass
     Private Sub txtbxG2_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtbxG2.TextChanged
         strInputG2 = txtbxG2.Text
         blnInputG2 = Double.TryParse(strInputG2, dblInputG2)
-        ' A zero or negative G2 leaves the flag True whatever the parse returned.
-        If dblInputG2 <= 0 Then
-            blnInputG2 = True
-        End If
     End Sub
 
     Private Sub txtbxS_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtbxS.TextChanged
