@@ -63,6 +63,11 @@ Public Class frmChannelVCircle
             Double.TryParse(strInputw, dblInputw)
             Double.TryParse(strInputd, dblInputd)
 
+            If dblInputd < 0 Or dblInputd > dblInputw Then
+                MessageBox.Show("Depth must lie between 0 and the pipe diameter.")
+                Exit Sub
+            End If
+
             If cbxMetric.Checked Then
 
                 ' The geometry and velocity are worked in feet (1 m = 3.280839895 ft) and
