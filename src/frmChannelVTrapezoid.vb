@@ -84,9 +84,10 @@ Public Class frmChannelVTrapezoid
 
             End If
 
-            ' When both slopes are 0 (vertical walls on both sides), nothing is calculated and the
-            ' outputs keep their previous text.
-            If dblInputs1 > 0 Or dblInputs2 > 0 Then
+            ' When both slopes are 0 (vertical walls on both sides), the channel is worked as a
+            ' rectangle. If neither slope is above zero and one is negative, the outputs keep their
+            ' previous text.
+            If dblInputs1 > 0 Or dblInputs2 > 0 Or (dblInputs1 = 0 And dblInputs2 = 0) Then
 
                 If dblInputs1 > 0 Then
 
