@@ -92,6 +92,8 @@ Public Class frmCulvertSelBox
             dblOutputRnd = dblOutputW Mod dblInputS
             If dblOutputRnd / dblInputS >= 0.5 Then
                 dblOutputN = 1 + dblOutputN
+            Else
+                dblOutputN = Math.Max(dblOutputN, 1)
             End If
 
             lblOutputN.Text = dblOutputN.ToString

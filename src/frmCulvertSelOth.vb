@@ -45,11 +45,11 @@ Public Class frmCulvertSelOth
             If dblOutputRnd >= 0.5 Then
                 dblOutputN = dblOutputNrem + 1
             Else
-                dblOutputN = dblOutputNrem
+                dblOutputN = Math.Max(dblOutputNrem, 1)
             End If
             lblOutputN.Text = FormatNumber(dblOutputN.ToString, 2)
-            ' When N comes out as 0, this Double division gives infinity instead of raising an
-            ' error.
+            ' N is at least 1 here. If N is NaN, this Double division gives NaN instead of
+            ' raising an error.
             dblOutputQN = dblInputQ / dblOutputN
             lblOutputQN.Text = FormatNumber(dblOutputQN.ToString, 3)
         End If
