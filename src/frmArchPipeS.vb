@@ -63,8 +63,7 @@ Public Class frmArchPipeS
             ' R and A are fixed fractions of rise, and of rise times span, in feet for each flow
             ' depth. Example: D 48 in, B 72 in, full gives R = 0.299×4 = 1.196 ft and A =
             ' 0.788×4×6 = 18.912 sq ft. With Q 50 cfs and n 0.013, S ≈ 0.00042. If no depth option
-            ' is checked, R and A keep their last values, which are zero before the first
-            ' calculation.
+            ' is checked, nothing is calculated and the previous result stays shown.
             If rbtnFull.Checked = True Then
                 dblInputR = 0.299 * (dblInputD / 12)
                 dblInputA = 0.788 * ((dblInputD / 12) * (dblInputB / 12))
@@ -74,6 +73,8 @@ Public Class frmArchPipeS
             ElseIf rbtnHalf.Checked = True Then
                 dblInputR = 0.312 * (dblInputD / 12)
                 dblInputA = 0.451 * ((dblInputD / 12) * (dblInputB / 12))
+            Else
+                Exit Sub
             End If
 
             '*****CALCULATE VARIABLE*****

@@ -51,7 +51,8 @@ Public Class frmRndPipeV
 
 
     Private Sub btnCalculate_Click(sender As Object, e As EventArgs) Handles btnCalculate.Click
-        ' Calculate does nothing, and leaves the old result shown, until all three inputs parse.
+        ' Calculate does nothing, and leaves the old result shown, until all three inputs parse
+        ' and a flow depth is chosen.
         If blnInputD And blnInputn And blnInputS Then
             Dim dblDiameter As Double = dblInputD
             If cbxMetric.Checked = True Then
@@ -69,6 +70,8 @@ Public Class frmRndPipeV
             ElseIf rbtnHalf.Checked = True Then
                 ' A half-full pipe has the same hydraulic radius as a full one, D/4.
                 dblInputR = (1 / 4) * (dblDiameter / 12)
+            Else
+                Exit Sub
             End If
             
 
