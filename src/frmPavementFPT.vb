@@ -33,7 +33,9 @@ Public Class frmPavementFPT
 
             dblOutputc = dblFP - dblT
             ' Each r has its own pair of coefficients for s and b. If no r button is checked, s
-            ' and b keep their values from the last calculation while c is updated.
+            ' and b stay 0 while c is updated.
+            dblOutputs = 0
+            dblOutputb = 0
             If rbtnr06.Checked = True Then
                 dblOutputs = 0.215 * dblOutputc
                 dblOutputb = 0.8625 * dblOutputc
