@@ -122,30 +122,33 @@ Public Class frmArchPipeQ
             'save all data and output
 
             myStream = New System.IO.StreamWriter(dlgSave.FileName, False)
-            ' Open reads these lines back in this exact order, so any change must be made in both
-            ' places.
-            myStream.WriteLine(txtbxTitle.Text)
-            If cbxMetric.Checked = True Then
-                myStream.WriteLine("Metric")
-            Else
-                myStream.WriteLine("English")
-            End If
-            If rbtnFull.Checked = True Then
-                myStream.WriteLine("Full")
-            ElseIf rbtnThreeFourths.Checked = True Then
-                myStream.WriteLine("ThreeFourths")
-            ElseIf rbtnHalf.Checked = True Then
-                myStream.WriteLine("Half")
-            Else
-                myStream.WriteLine("") 'no option chosen: the line stays, empty
-            End If
-            myStream.WriteLine(txtbxD.Text)
-            myStream.WriteLine(txtbxB.Text)
-            myStream.WriteLine(txtbxS.Text)
-            myStream.WriteLine(txtbxn.Text)
-            myStream.WriteLine(lblOutputCFS.Text)
-            myStream.WriteLine(lblOutputGPM.Text)
-            myStream.Close()
+            Try
+                ' Open reads these lines back in this exact order, so any change must be made in both
+                ' places.
+                myStream.WriteLine(txtbxTitle.Text)
+                If cbxMetric.Checked = True Then
+                    myStream.WriteLine("Metric")
+                Else
+                    myStream.WriteLine("English")
+                End If
+                If rbtnFull.Checked = True Then
+                    myStream.WriteLine("Full")
+                ElseIf rbtnThreeFourths.Checked = True Then
+                    myStream.WriteLine("ThreeFourths")
+                ElseIf rbtnHalf.Checked = True Then
+                    myStream.WriteLine("Half")
+                Else
+                    myStream.WriteLine("") 'no option chosen: the line stays, empty
+                End If
+                myStream.WriteLine(txtbxD.Text)
+                myStream.WriteLine(txtbxB.Text)
+                myStream.WriteLine(txtbxS.Text)
+                myStream.WriteLine(txtbxn.Text)
+                myStream.WriteLine(lblOutputCFS.Text)
+                myStream.WriteLine(lblOutputGPM.Text)
+            Finally
+                myStream.Close()
+            End Try
         End If
     End Sub
 

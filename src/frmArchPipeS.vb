@@ -107,28 +107,31 @@ Public Class frmArchPipeS
         Dim dlgResults As DialogResult = dlgSave.ShowDialog()
         If dlgResults = Windows.Forms.DialogResult.OK Then
             strmWrite = New System.IO.StreamWriter(dlgSave.FileName, False)
-            strmWrite.WriteLine(txtbxTitle.Text)
-            If cbxMetric.Checked = True Then
-                strmWrite.WriteLine("Metric")
-            Else
-                strmWrite.WriteLine("English")
-            End If
-            If rbtnFull.Checked = True Then
-                strmWrite.WriteLine("Full")
-            ElseIf rbtnThreeFourths.Checked = True Then
-                strmWrite.WriteLine("ThreeFourths")
-            ElseIf rbtnHalf.Checked = True Then
-                strmWrite.WriteLine("Half")
-            Else
-                strmWrite.WriteLine("") 'no option chosen: the line stays, empty
-            End If
-            strmWrite.WriteLine(txtbxD.Text)
-            strmWrite.WriteLine(txtbxB.Text)
-            strmWrite.WriteLine(txtbxQ.Text)
-            strmWrite.WriteLine(txtbxn.Text)
-            strmWrite.WriteLine(lblOutputS.Text)
+            Try
+                strmWrite.WriteLine(txtbxTitle.Text)
+                If cbxMetric.Checked = True Then
+                    strmWrite.WriteLine("Metric")
+                Else
+                    strmWrite.WriteLine("English")
+                End If
+                If rbtnFull.Checked = True Then
+                    strmWrite.WriteLine("Full")
+                ElseIf rbtnThreeFourths.Checked = True Then
+                    strmWrite.WriteLine("ThreeFourths")
+                ElseIf rbtnHalf.Checked = True Then
+                    strmWrite.WriteLine("Half")
+                Else
+                    strmWrite.WriteLine("") 'no option chosen: the line stays, empty
+                End If
+                strmWrite.WriteLine(txtbxD.Text)
+                strmWrite.WriteLine(txtbxB.Text)
+                strmWrite.WriteLine(txtbxQ.Text)
+                strmWrite.WriteLine(txtbxn.Text)
+                strmWrite.WriteLine(lblOutputS.Text)
 
-            strmWrite.Close()
+            Finally
+                strmWrite.Close()
+            End Try
 
         End If
     End Sub

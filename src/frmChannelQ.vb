@@ -106,18 +106,21 @@ Public Class frmChannelQ
             ' Writes seven lines in a fixed order and overwrites any existing file. The Open
             ' handler must read them in the same order.
             Dim writer As New System.IO.StreamWriter(dlgSave.FileName, False) 'creates input variable to dialog box
-            writer.WriteLine(txtbxTitle.Text) 'title of calculation
-            If cbxMetric.Checked = True Then
-                writer.WriteLine("Metric")
-            Else
-                writer.WriteLine("English")
-            End If
-            writer.WriteLine(txtbxA.Text) 'cross sectional area
-            writer.WriteLine(txtbxR.Text) 'hydraulic radius
-            writer.WriteLine(txtbxS.Text) 'slope
-            writer.WriteLine(txtbxn.Text) 'manning's n
-            writer.WriteLine(lblOutput.Text) 'this is the flow calculated from channel with user inputs
-            writer.Close() 'closeStreamWriter
+            Try
+                writer.WriteLine(txtbxTitle.Text) 'title of calculation
+                If cbxMetric.Checked = True Then
+                    writer.WriteLine("Metric")
+                Else
+                    writer.WriteLine("English")
+                End If
+                writer.WriteLine(txtbxA.Text) 'cross sectional area
+                writer.WriteLine(txtbxR.Text) 'hydraulic radius
+                writer.WriteLine(txtbxS.Text) 'slope
+                writer.WriteLine(txtbxn.Text) 'manning's n
+                writer.WriteLine(lblOutput.Text) 'this is the flow calculated from channel with user inputs
+            Finally
+                writer.Close() 'closeStreamWriter
+            End Try
         End If
 
     End Sub

@@ -122,22 +122,25 @@ Public Class frmChannelQCircle
             ' False overwrites the file. These eleven lines must stay in the same order as the
             ' reads in the Open command.
             Dim sw As New StreamWriter(dlgSave.FileName, False)
-            sw.WriteLine(txtbxTitle.Text)
-            If cbxMetric.Checked = True Then
-                sw.WriteLine("Metric")
-            Else
-                sw.WriteLine("English")
-            End If
-            sw.WriteLine(txtbxw.Text)
-            sw.WriteLine(txtbxd.Text)
-            sw.WriteLine(txtbxS.Text)
-            sw.WriteLine(txtbxn.Text)
-            sw.WriteLine(lblOutputTW.Text)
-            sw.WriteLine(lblOutputA.Text)
-            sw.WriteLine(lblOutputWp.Text)
-            sw.WriteLine(lblOutputR.Text)
-            sw.WriteLine(lblOutput.Text)
-            sw.Close()
+            Try
+                sw.WriteLine(txtbxTitle.Text)
+                If cbxMetric.Checked = True Then
+                    sw.WriteLine("Metric")
+                Else
+                    sw.WriteLine("English")
+                End If
+                sw.WriteLine(txtbxw.Text)
+                sw.WriteLine(txtbxd.Text)
+                sw.WriteLine(txtbxS.Text)
+                sw.WriteLine(txtbxn.Text)
+                sw.WriteLine(lblOutputTW.Text)
+                sw.WriteLine(lblOutputA.Text)
+                sw.WriteLine(lblOutputWp.Text)
+                sw.WriteLine(lblOutputR.Text)
+                sw.WriteLine(lblOutput.Text)
+            Finally
+                sw.Close()
+            End Try
         End If
     End Sub
 

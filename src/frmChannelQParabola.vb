@@ -97,28 +97,31 @@ Public Class frmChannelQParabola
         If dlgResult = Windows.Forms.DialogResult.OK Then
             ' Create (or overwrite) the text file, and assign it to WriteFile.
             WriteFile = New StreamWriter(dlgSave.FileName, False)
+            Try
 
-            ' Write the contents of the text box on the form to the text file.
-            WriteFile.WriteLine(txtbxTitle.Text)
-            ' Line order must match the reads in the Open handler: title, units, w, d, S, n, A,
-            ' Wp, R, Q.
-            If cbxMetric.Checked = True Then
-                WriteFile.WriteLine("Metric")
-            Else
-                WriteFile.WriteLine("English")
-            End If
-            WriteFile.WriteLine(txtbxw.Text)
-            WriteFile.WriteLine(txtbxd.Text)
-            WriteFile.WriteLine(txtbxS.Text)
-            WriteFile.WriteLine(txtbxn.Text)
-            WriteFile.WriteLine(lblOutputA.Text)
-            WriteFile.WriteLine(lblOutputWp.Text)
-            WriteFile.WriteLine(lblOutputR.Text)
-            WriteFile.WriteLine(lblOutput.Text)
+                ' Write the contents of the text box on the form to the text file.
+                WriteFile.WriteLine(txtbxTitle.Text)
+                ' Line order must match the reads in the Open handler: title, units, w, d, S, n, A,
+                ' Wp, R, Q.
+                If cbxMetric.Checked = True Then
+                    WriteFile.WriteLine("Metric")
+                Else
+                    WriteFile.WriteLine("English")
+                End If
+                WriteFile.WriteLine(txtbxw.Text)
+                WriteFile.WriteLine(txtbxd.Text)
+                WriteFile.WriteLine(txtbxS.Text)
+                WriteFile.WriteLine(txtbxn.Text)
+                WriteFile.WriteLine(lblOutputA.Text)
+                WriteFile.WriteLine(lblOutputWp.Text)
+                WriteFile.WriteLine(lblOutputR.Text)
+                WriteFile.WriteLine(lblOutput.Text)
 
 
-            ' Close the text file.
-            WriteFile.Close()
+            Finally
+                ' Close the text file.
+                WriteFile.Close()
+            End Try
         End If
     End Sub
 

@@ -117,23 +117,26 @@ Public Class frmChannelQRectangle
         If result = DialogResult.OK Then
             ' False overwrites any existing file at this path.
             Dim objWriter As New System.IO.StreamWriter(dlgSave.FileName, False)
-            ' The file is ten lines in this fixed order. Open reads them back by position, so both
-            ' lists must change together.
-            objWriter.WriteLine(txtbxTitle.Text) ' output calculation title,.
-            If cbxMetric.Checked = True Then
-                objWriter.WriteLine("Metric") ' output flow units,.
-            Else : objWriter.WriteLine("English")
-            End If
-            objWriter.WriteLine(txtbxw.Text) ' output channel width,.
-            objWriter.WriteLine(txtbxd.Text) ' output channel depth,.
-            objWriter.WriteLine(txtbxS.Text) ' output channel slope,.
-            objWriter.WriteLine(txtbxn.Text) ' output Manning's coefficient,.
-            objWriter.WriteLine(lblOutputA.Text) ' output area,.
-            objWriter.WriteLine(lblOutputWp.Text) ' output wet perimeter,.
-            objWriter.WriteLine(lblOutputR.Text) ' output hydraulic radius,.
-            objWriter.WriteLine(lblOutput.Text) ' output flow,.
+            Try
+                ' The file is ten lines in this fixed order. Open reads them back by position, so both
+                ' lists must change together.
+                objWriter.WriteLine(txtbxTitle.Text) ' output calculation title,.
+                If cbxMetric.Checked = True Then
+                    objWriter.WriteLine("Metric") ' output flow units,.
+                Else : objWriter.WriteLine("English")
+                End If
+                objWriter.WriteLine(txtbxw.Text) ' output channel width,.
+                objWriter.WriteLine(txtbxd.Text) ' output channel depth,.
+                objWriter.WriteLine(txtbxS.Text) ' output channel slope,.
+                objWriter.WriteLine(txtbxn.Text) ' output Manning's coefficient,.
+                objWriter.WriteLine(lblOutputA.Text) ' output area,.
+                objWriter.WriteLine(lblOutputWp.Text) ' output wet perimeter,.
+                objWriter.WriteLine(lblOutputR.Text) ' output hydraulic radius,.
+                objWriter.WriteLine(lblOutput.Text) ' output flow,.
 
-            objWriter.Close()
+            Finally
+                objWriter.Close()
+            End Try
         End If
     End Sub
     Private Sub ToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem1.Click

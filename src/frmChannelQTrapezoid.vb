@@ -137,23 +137,26 @@ Public Class frmChannelQTrapezoid
             ' The file holds 13 lines in a fixed order, and Open reads them back in the same
             ' order.
             Dim soutfile As New StreamWriter(dlgSave.FileName, False)
-            soutfile.WriteLine(txtbxTitle.Text)
-            If cbxMetric.Checked = True Then
-                soutfile.WriteLine("Metric")
-            Else : soutfile.WriteLine("English")
-            End If
-            soutfile.WriteLine(txtbxs1.Text)
-            soutfile.WriteLine(txtbxs2.Text)
-            soutfile.WriteLine(txtbxw.Text)
-            soutfile.WriteLine(txtbxd.Text)
-            soutfile.WriteLine(txtbxS.Text)
-            soutfile.WriteLine(txtbxn.Text)
-            soutfile.WriteLine(lblOutputTW.Text)
-            soutfile.WriteLine(lblOutputA.Text)
-            soutfile.WriteLine(lblOutputWp.Text)
-            soutfile.WriteLine(lblOutputR.Text)
-            soutfile.WriteLine(lblOutput.Text)
-            soutfile.Close()
+            Try
+                soutfile.WriteLine(txtbxTitle.Text)
+                If cbxMetric.Checked = True Then
+                    soutfile.WriteLine("Metric")
+                Else : soutfile.WriteLine("English")
+                End If
+                soutfile.WriteLine(txtbxs1.Text)
+                soutfile.WriteLine(txtbxs2.Text)
+                soutfile.WriteLine(txtbxw.Text)
+                soutfile.WriteLine(txtbxd.Text)
+                soutfile.WriteLine(txtbxS.Text)
+                soutfile.WriteLine(txtbxn.Text)
+                soutfile.WriteLine(lblOutputTW.Text)
+                soutfile.WriteLine(lblOutputA.Text)
+                soutfile.WriteLine(lblOutputWp.Text)
+                soutfile.WriteLine(lblOutputR.Text)
+                soutfile.WriteLine(lblOutput.Text)
+            Finally
+                soutfile.Close()
+            End Try
         Else
             'user canceled; don't save
         End If

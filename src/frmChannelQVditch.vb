@@ -147,26 +147,29 @@ Public Class frmChannelQVditch
 
             ' The line order written here must match the order read back in Open.
             Dim writer As New System.IO.StreamWriter(dlgSave.FileName, False)
+            Try
 
-            writer.WriteLine(txtbxTitle.Text)
-            If cbxMetric.Checked = True Then
-                writer.WriteLine("Metric")
-            Else
-                writer.WriteLine("English")
-            End If
+                writer.WriteLine(txtbxTitle.Text)
+                If cbxMetric.Checked = True Then
+                    writer.WriteLine("Metric")
+                Else
+                    writer.WriteLine("English")
+                End If
 
-            writer.WriteLine(txtbxs1.Text)
-            writer.WriteLine(txtbxs2.Text)
-            writer.WriteLine(txtbxd.Text)
-            writer.WriteLine(txtbxS.Text)
-            writer.WriteLine(txtbxn.Text)
-            writer.WriteLine(lblOutputTW.Text)
-            writer.WriteLine(lblOutputA.Text)
-            writer.WriteLine(lblOutputWp.Text)
-            writer.WriteLine(lblOutputR.Text)
-            writer.WriteLine(lblOutput.Text)
+                writer.WriteLine(txtbxs1.Text)
+                writer.WriteLine(txtbxs2.Text)
+                writer.WriteLine(txtbxd.Text)
+                writer.WriteLine(txtbxS.Text)
+                writer.WriteLine(txtbxn.Text)
+                writer.WriteLine(lblOutputTW.Text)
+                writer.WriteLine(lblOutputA.Text)
+                writer.WriteLine(lblOutputWp.Text)
+                writer.WriteLine(lblOutputR.Text)
+                writer.WriteLine(lblOutput.Text)
 
-            writer.Close()
+            Finally
+                writer.Close()
+            End Try
         End If
     End Sub
 

@@ -144,26 +144,29 @@ Public Class frmChannelVCircle
 
         If dlgResult = Windows.Forms.DialogResult.OK Then
             Dim outFile As StreamWriter = New StreamWriter(dlgSave.FileName, False)
-            ' This line order is the file format, and the Open handler reads it back in the same
-            ' order.
-            outFile.WriteLine(txtbxTitle.Text)
-            If cbxMetric.Checked = True Then
-                outFile.WriteLine("Metric")
-            Else
-                outFile.WriteLine("English")
-            End If
-            outFile.WriteLine(txtbxw.Text)
-            outFile.WriteLine(txtbxd.Text)
-            outFile.WriteLine(txtbxS.Text)
-            outFile.WriteLine(txtbxn.Text)
+            Try
+                ' This line order is the file format, and the Open handler reads it back in the same
+                ' order.
+                outFile.WriteLine(txtbxTitle.Text)
+                If cbxMetric.Checked = True Then
+                    outFile.WriteLine("Metric")
+                Else
+                    outFile.WriteLine("English")
+                End If
+                outFile.WriteLine(txtbxw.Text)
+                outFile.WriteLine(txtbxd.Text)
+                outFile.WriteLine(txtbxS.Text)
+                outFile.WriteLine(txtbxn.Text)
 
-            outFile.WriteLine(lblOutputTW.Text)
-            outFile.WriteLine(lblOutputA.Text)
-            outFile.WriteLine(lblOutputWp.Text)
-            outFile.WriteLine(lblOutputR.Text)
+                outFile.WriteLine(lblOutputTW.Text)
+                outFile.WriteLine(lblOutputA.Text)
+                outFile.WriteLine(lblOutputWp.Text)
+                outFile.WriteLine(lblOutputR.Text)
 
-            outFile.WriteLine(lblOutput.Text)
-            outFile.Close()
+                outFile.WriteLine(lblOutput.Text)
+            Finally
+                outFile.Close()
+            End Try
         End If
     End Sub
 

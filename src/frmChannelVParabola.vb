@@ -125,21 +125,24 @@ Public Class frmChannelVParabola
             ' This overwrites the chosen file. The ten-line order here (title, unit flag, w, d, S,
             ' n, A, Wp, R, V) must match the reads in Open.
             srOutputFile = New StreamWriter(Me.dlgSave.FileName, False)
-            srOutputFile.WriteLine(Me.txtbxTitle.Text)
-            If cbxMetric.Checked Then
-                srOutputFile.WriteLine("Metric")
-            Else
-                srOutputFile.WriteLine("English")
-            End If
-            srOutputFile.WriteLine(Me.txtbxw.Text)
-            srOutputFile.WriteLine(Me.txtbxd.Text)
-            srOutputFile.WriteLine(Me.txtbxS.Text)
-            srOutputFile.WriteLine(Me.txtbxn.Text)
-            srOutputFile.WriteLine(Me.lblOutputA.Text)
-            srOutputFile.WriteLine(Me.lblOutputWp.Text)
-            srOutputFile.WriteLine(Me.lblOutputR.Text)
-            srOutputFile.WriteLine(Me.lblOutput.Text)
-            srOutputFile.Close()
+            Try
+                srOutputFile.WriteLine(Me.txtbxTitle.Text)
+                If cbxMetric.Checked Then
+                    srOutputFile.WriteLine("Metric")
+                Else
+                    srOutputFile.WriteLine("English")
+                End If
+                srOutputFile.WriteLine(Me.txtbxw.Text)
+                srOutputFile.WriteLine(Me.txtbxd.Text)
+                srOutputFile.WriteLine(Me.txtbxS.Text)
+                srOutputFile.WriteLine(Me.txtbxn.Text)
+                srOutputFile.WriteLine(Me.lblOutputA.Text)
+                srOutputFile.WriteLine(Me.lblOutputWp.Text)
+                srOutputFile.WriteLine(Me.lblOutputR.Text)
+                srOutputFile.WriteLine(Me.lblOutput.Text)
+            Finally
+                srOutputFile.Close()
+            End Try
         End If
 
     End Sub

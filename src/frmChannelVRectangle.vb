@@ -95,25 +95,28 @@ Public Class frmChannelVRectangle
         If result = Windows.Forms.DialogResult.OK Then
             ' The line order written here must match the order the Open handler reads back.
             Dim sw As New System.IO.StreamWriter(dlgSave.FileName, append:=False)
-            'save the title and metric conversion
-            sw.WriteLine(txtbxTitle.Text)
-            If cbxMetric.Checked = True Then
-                sw.WriteLine("Metric")
-            Else
-                sw.WriteLine("English")
-            End If
-            'Save Inputs
-            sw.WriteLine(txtbxw.Text)
-            sw.WriteLine(txtbxd.Text)
-            sw.WriteLine(txtbxS.Text)
-            sw.WriteLine(txtbxn.Text)
-            'Save outputs
-            sw.WriteLine(lblOutputA.Text)
-            sw.WriteLine(lblOutputWp.Text)
-            sw.WriteLine(lblOutputR.Text)
-            sw.WriteLine(lblOutput.Text)
-            'Close
-            sw.Close()
+            Try
+                'save the title and metric conversion
+                sw.WriteLine(txtbxTitle.Text)
+                If cbxMetric.Checked = True Then
+                    sw.WriteLine("Metric")
+                Else
+                    sw.WriteLine("English")
+                End If
+                'Save Inputs
+                sw.WriteLine(txtbxw.Text)
+                sw.WriteLine(txtbxd.Text)
+                sw.WriteLine(txtbxS.Text)
+                sw.WriteLine(txtbxn.Text)
+                'Save outputs
+                sw.WriteLine(lblOutputA.Text)
+                sw.WriteLine(lblOutputWp.Text)
+                sw.WriteLine(lblOutputR.Text)
+                sw.WriteLine(lblOutput.Text)
+            Finally
+                'Close
+                sw.Close()
+            End Try
         End If
     End Sub
 

@@ -193,42 +193,45 @@ Public Class frmChannelVTrapezoid
             ' Passing False overwrites any existing file. The line order written here must match
             ' the order read in the Open handler.
             SW = New StreamWriter(dlgSave.FileName, False)
+            Try
 
-            SW.WriteLine(txtbxTitle.Text)
+                SW.WriteLine(txtbxTitle.Text)
 
-            If cbxMetric.Checked = True Then
+                If cbxMetric.Checked = True Then
 
-                SW.WriteLine("Metric")
+                    SW.WriteLine("Metric")
 
-            Else
+                Else
 
-                SW.WriteLine("English")
+                    SW.WriteLine("English")
 
-            End If
+                End If
 
-            SW.WriteLine(txtbxs1.Text)
+                SW.WriteLine(txtbxs1.Text)
 
-            SW.WriteLine(txtbxs2.Text)
+                SW.WriteLine(txtbxs2.Text)
 
-            SW.WriteLine(txtbxw.Text)
+                SW.WriteLine(txtbxw.Text)
 
-            SW.WriteLine(txtbxd.Text)
+                SW.WriteLine(txtbxd.Text)
 
-            SW.WriteLine(txtbxS.Text)
+                SW.WriteLine(txtbxS.Text)
 
-            SW.WriteLine(txtbxn.Text)
+                SW.WriteLine(txtbxn.Text)
 
-            SW.WriteLine(lblOutputTW.Text)
+                SW.WriteLine(lblOutputTW.Text)
 
-            SW.WriteLine(lblOutputA.Text)
+                SW.WriteLine(lblOutputA.Text)
 
-            SW.WriteLine(lblOutputWp.Text)
+                SW.WriteLine(lblOutputWp.Text)
 
-            SW.WriteLine(lblOutputR.Text)
+                SW.WriteLine(lblOutputR.Text)
 
-            SW.WriteLine(lblOutput.Text)
+                SW.WriteLine(lblOutput.Text)
 
-            SW.Close()
+            Finally
+                SW.Close()
+            End Try
 
         End If
 

@@ -140,25 +140,28 @@ Public Class frmChannelVVditch
 
         If result = Windows.Forms.DialogResult.OK Then
             objWriter = New System.IO.StreamWriter(dlgSave.FileName, False)
+            Try
 
-            objWriter.WriteLine(txtbxTitle.Text)
-            If cbxMetric.Checked = True Then
-                objWriter.WriteLine("Metric")
-            Else : objWriter.WriteLine("English")
-            End If
+                objWriter.WriteLine(txtbxTitle.Text)
+                If cbxMetric.Checked = True Then
+                    objWriter.WriteLine("Metric")
+                Else : objWriter.WriteLine("English")
+                End If
 
-            objWriter.WriteLine(txtbxs1.Text)
-            objWriter.WriteLine(txtbxs2.Text)
-            objWriter.WriteLine(txtbxd.Text)
-            objWriter.WriteLine(txtbxS.Text)
-            objWriter.WriteLine(txtbxn.Text)
-            objWriter.WriteLine(lblOutputTW.Text)
-            objWriter.WriteLine(lblOutputA.Text)
-            objWriter.WriteLine(lblOutputWp.Text)
-            objWriter.WriteLine(lblOutputR.Text)
-            objWriter.WriteLine(lblOutput.Text)
+                objWriter.WriteLine(txtbxs1.Text)
+                objWriter.WriteLine(txtbxs2.Text)
+                objWriter.WriteLine(txtbxd.Text)
+                objWriter.WriteLine(txtbxS.Text)
+                objWriter.WriteLine(txtbxn.Text)
+                objWriter.WriteLine(lblOutputTW.Text)
+                objWriter.WriteLine(lblOutputA.Text)
+                objWriter.WriteLine(lblOutputWp.Text)
+                objWriter.WriteLine(lblOutputR.Text)
+                objWriter.WriteLine(lblOutput.Text)
 
-            objWriter.Close()
+            Finally
+                objWriter.Close()
+            End Try
         End If
 
     End Sub

@@ -177,28 +177,31 @@ Public Class frmCulvertOvalOC
 
             'Open file to write to
             strWriter = New System.IO.StreamWriter(strFileName, False)
+            Try
 
-            'Write contents of text box to file that is being created
-            strWriter.WriteLine(txtbxTitle.Text)
+                'Write contents of text box to file that is being created
+                strWriter.WriteLine(txtbxTitle.Text)
 
-            ' Load only checks for the exact text "Metric"; any other second line is read as
-            ' English.
-            If cbxMetric.Checked = True Then
-                strWriter.WriteLine("Metric")
-            Else
-                strWriter.WriteLine("English")
-            End If
+                ' Load only checks for the exact text "Metric"; any other second line is read as
+                ' English.
+                If cbxMetric.Checked = True Then
+                    strWriter.WriteLine("Metric")
+                Else
+                    strWriter.WriteLine("English")
+                End If
 
-            strWriter.WriteLine(txtbxKe.Text)
-            strWriter.WriteLine(txtbxB.Text)
-            strWriter.WriteLine(txtbxD.Text)
-            strWriter.WriteLine(txtbxn.Text)
-            strWriter.WriteLine(txtbxL.Text)
-            strWriter.WriteLine(txtbxQ.Text)
-            strWriter.WriteLine(lblOutputH.Text)
+                strWriter.WriteLine(txtbxKe.Text)
+                strWriter.WriteLine(txtbxB.Text)
+                strWriter.WriteLine(txtbxD.Text)
+                strWriter.WriteLine(txtbxn.Text)
+                strWriter.WriteLine(txtbxL.Text)
+                strWriter.WriteLine(txtbxQ.Text)
+                strWriter.WriteLine(lblOutputH.Text)
 
-            'Close file
-            strWriter.Close()
+            Finally
+                'Close file
+                strWriter.Close()
+            End Try
         Else
             'Do Nothing.
         End If

@@ -131,32 +131,35 @@ Public Class frmCulvertSelBox
             'create new file to write to
             '------ change "append" to "True" as 2nd arguement to append (false overwrites)
             Dim objWriter As New System.IO.StreamWriter(dlgSave.FileName, False)
+            Try
 
-            ' The line order here must match the order the open handler reads.
-            objWriter.WriteLine(txtbxTitle.Text)
+                ' The line order here must match the order the open handler reads.
+                objWriter.WriteLine(txtbxTitle.Text)
 
-            'unit system
-            If cbxMetric.Checked Then
-                objWriter.WriteLine("Metric")
-            Else
-                objWriter.WriteLine("English")
-            End If
+                'unit system
+                If cbxMetric.Checked Then
+                    objWriter.WriteLine("Metric")
+                Else
+                    objWriter.WriteLine("English")
+                End If
 
-            'input variables
-            objWriter.WriteLine(txtbxHWmax.Text)
-            objWriter.WriteLine(txtbxDmax.Text)
-            objWriter.WriteLine(txtbxQ.Text)
+                'input variables
+                objWriter.WriteLine(txtbxHWmax.Text)
+                objWriter.WriteLine(txtbxDmax.Text)
+                objWriter.WriteLine(txtbxQ.Text)
 
-            'output variables
-            objWriter.WriteLine(lblOutputHal.Text)
-            objWriter.WriteLine(lblOutputAR.Text)
-            objWriter.WriteLine(lblOutputW.Text)
-            objWriter.WriteLine(txtbxS.Text)
-            objWriter.WriteLine(lblOutputN.Text)
-            objWriter.WriteLine(lblOutputQN.Text)
+                'output variables
+                objWriter.WriteLine(lblOutputHal.Text)
+                objWriter.WriteLine(lblOutputAR.Text)
+                objWriter.WriteLine(lblOutputW.Text)
+                objWriter.WriteLine(txtbxS.Text)
+                objWriter.WriteLine(lblOutputN.Text)
+                objWriter.WriteLine(lblOutputQN.Text)
 
-            'close file
-            objWriter.Close()
+            Finally
+                'close file
+                objWriter.Close()
+            End Try
 
         End If
 

@@ -87,21 +87,24 @@ Public Class frmCulvertSelOth
             ' The file holds ten lines in a fixed order that the Open handler reads back in the
             ' same order, and an existing file is overwritten.
             strstrm = New System.IO.StreamWriter(dlgSave.FileName, False)
-            strstrm.WriteLine(txtbxTitle.Text)
-            If cbxMetric.Checked = True Then
-                strstrm.WriteLine("Metric")
-            Else
-                strstrm.WriteLine("English")
-            End If
-            strstrm.WriteLine(txtbxHWmax.Text)
-            strstrm.WriteLine(txtbxDmax.Text)
-            strstrm.WriteLine(txtbxQ.Text)
-            strstrm.WriteLine(txtbxA.Text)
-            strstrm.WriteLine(lblOutputHal.Text)
-            strstrm.WriteLine(lblOutputAR.Text)
-            strstrm.WriteLine(lblOutputN.Text)
-            strstrm.WriteLine(lblOutputQN.Text)
-            strstrm.Close()
+            Try
+                strstrm.WriteLine(txtbxTitle.Text)
+                If cbxMetric.Checked = True Then
+                    strstrm.WriteLine("Metric")
+                Else
+                    strstrm.WriteLine("English")
+                End If
+                strstrm.WriteLine(txtbxHWmax.Text)
+                strstrm.WriteLine(txtbxDmax.Text)
+                strstrm.WriteLine(txtbxQ.Text)
+                strstrm.WriteLine(txtbxA.Text)
+                strstrm.WriteLine(lblOutputHal.Text)
+                strstrm.WriteLine(lblOutputAR.Text)
+                strstrm.WriteLine(lblOutputN.Text)
+                strstrm.WriteLine(lblOutputQN.Text)
+            Finally
+                strstrm.Close()
+            End Try
         End If
     End Sub
 

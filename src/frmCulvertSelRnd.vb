@@ -99,21 +99,24 @@ Public Class frmCulvertSelRnd
         If dlgResult = Windows.Forms.DialogResult.OK Then
             ' Save and Open depend on the same order of ten lines. Change both together.
             Dim fileout As New System.IO.StreamWriter(dlgSave.FileName, False)
-            fileout.WriteLine(txtbxTitle.Text)
-            If cbxMetric.Checked = True Then
-                fileout.WriteLine("Metric")
-            Else
-                fileout.WriteLine("English")
-            End If
-            fileout.WriteLine(txtbxHWmax.Text)
-            fileout.WriteLine(txtbxDmax.Text)
-            fileout.WriteLine(txtbxQ.Text)
-            fileout.WriteLine(txtbxD.Text)
-            fileout.WriteLine(lblOutputHal.Text)
-            fileout.WriteLine(lblOutputAR.Text)
-            fileout.WriteLine(lblOutputN.Text)
-            fileout.WriteLine(lblOutputQN.Text)
-            fileout.Close()
+            Try
+                fileout.WriteLine(txtbxTitle.Text)
+                If cbxMetric.Checked = True Then
+                    fileout.WriteLine("Metric")
+                Else
+                    fileout.WriteLine("English")
+                End If
+                fileout.WriteLine(txtbxHWmax.Text)
+                fileout.WriteLine(txtbxDmax.Text)
+                fileout.WriteLine(txtbxQ.Text)
+                fileout.WriteLine(txtbxD.Text)
+                fileout.WriteLine(lblOutputHal.Text)
+                fileout.WriteLine(lblOutputAR.Text)
+                fileout.WriteLine(lblOutputN.Text)
+                fileout.WriteLine(lblOutputQN.Text)
+            Finally
+                fileout.Close()
+            End Try
         End If
     End Sub
 

@@ -102,24 +102,27 @@ Public Class frmCulvertsArchPipeOC
             ' The file is nine lines: title, unit flag, Ke, B, D, n, L, Q, result. The reader
             ' expects this exact order.
             Dim sw As New IO.StreamWriter(dlgSave.FileName, False)
+            Try
 
-            sw.WriteLine(txtbxTitle.Text)
-            If cbxMetric.Checked = True Then
-                sw.WriteLine("Metric")
-            Else
-                sw.WriteLine("English")
-            End If
+                sw.WriteLine(txtbxTitle.Text)
+                If cbxMetric.Checked = True Then
+                    sw.WriteLine("Metric")
+                Else
+                    sw.WriteLine("English")
+                End If
 
-            sw.WriteLine(txtbxKe.Text)
-            sw.WriteLine(txtbxB.Text)
-            sw.WriteLine(txtbxD.Text)
-            sw.WriteLine(txtbxn.Text)
-            sw.WriteLine(txtbxL.Text)
-            sw.WriteLine(txtbxQ.Text)
+                sw.WriteLine(txtbxKe.Text)
+                sw.WriteLine(txtbxB.Text)
+                sw.WriteLine(txtbxD.Text)
+                sw.WriteLine(txtbxn.Text)
+                sw.WriteLine(txtbxL.Text)
+                sw.WriteLine(txtbxQ.Text)
 
-            sw.WriteLine(lblOutputH.Text)
+                sw.WriteLine(lblOutputH.Text)
 
-            sw.Close()
+            Finally
+                sw.Close()
+            End Try
         End If
 
     End Sub

@@ -93,19 +93,22 @@ Public Class frmCulvertsBoxOC
             ' Writes eight lines in a fixed order. The Open handler reads them back in that same
             ' order.
             Dim writer As New System.IO.StreamWriter(dlgSave.FileName, False)
-            writer.WriteLine(txtbxTitle.Text)
-            If cbxMetric.Checked = True Then
-                writer.WriteLine("Metric")
-            Else
-                writer.WriteLine("English")
-            End If
-            writer.WriteLine(txtbxKe.Text)
-            writer.WriteLine(txtbxD.Text)
-            writer.WriteLine(txtbxn.Text)
-            writer.WriteLine(txtbxL.Text)
-            writer.WriteLine(txtbxQ.Text)
-            writer.WriteLine(lblOutputH.Text)
-            writer.Close()
+            Try
+                writer.WriteLine(txtbxTitle.Text)
+                If cbxMetric.Checked = True Then
+                    writer.WriteLine("Metric")
+                Else
+                    writer.WriteLine("English")
+                End If
+                writer.WriteLine(txtbxKe.Text)
+                writer.WriteLine(txtbxD.Text)
+                writer.WriteLine(txtbxn.Text)
+                writer.WriteLine(txtbxL.Text)
+                writer.WriteLine(txtbxQ.Text)
+                writer.WriteLine(lblOutputH.Text)
+            Finally
+                writer.Close()
+            End Try
         End If
     End Sub
 

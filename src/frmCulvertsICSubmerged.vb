@@ -92,25 +92,28 @@ Public Class frmCulvertsICSubmerged
             ' File layout is one value per line: title, unit word, A, Q, S, D, c, Y, HW. Open
             ' reads in exactly this order, so change both together.
             Dim FileStream As New System.IO.StreamWriter(dlgSave.FileName, False)
+            Try
 
-            FileStream.WriteLine(txtbxTitle.Text)
+                FileStream.WriteLine(txtbxTitle.Text)
 
-            If cbxMetric.Checked = True Then
-                FileStream.WriteLine("Metric")
-            Else
-                FileStream.WriteLine("English")
-            End If
+                If cbxMetric.Checked = True Then
+                    FileStream.WriteLine("Metric")
+                Else
+                    FileStream.WriteLine("English")
+                End If
 
-            FileStream.WriteLine(txtbxA.Text)
-            FileStream.WriteLine(txtbxQ.Text)
-            FileStream.WriteLine(txtbxS.Text)
-            FileStream.WriteLine(txtbxD.Text)
-            FileStream.WriteLine(txtbxc.Text)
-            FileStream.WriteLine(txtbxY.Text)
-            FileStream.WriteLine(lblOutputHW.Text)
+                FileStream.WriteLine(txtbxA.Text)
+                FileStream.WriteLine(txtbxQ.Text)
+                FileStream.WriteLine(txtbxS.Text)
+                FileStream.WriteLine(txtbxD.Text)
+                FileStream.WriteLine(txtbxc.Text)
+                FileStream.WriteLine(txtbxY.Text)
+                FileStream.WriteLine(lblOutputHW.Text)
 
 
-            FileStream.Close()
+            Finally
+                FileStream.Close()
+            End Try
 
 
         End If

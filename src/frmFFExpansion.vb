@@ -109,21 +109,24 @@ Public Class frmFFExpansion
             ' The file is overwritten rather than appended. Open reads the lines back in this
             ' exact order, so both must change together.
             fOut = New IO.StreamWriter(dlgSave.FileName, False)
+            Try
 
-            fOut.WriteLine(txtbxTitle.Text)
-            If cbxMetric.Checked = True Then
-                fOut.WriteLine("Metric")
-            Else
-                fOut.WriteLine("English")
-            End If
-            fOut.WriteLine(txtbxV1.Text)
-            fOut.WriteLine(txtbxV2.Text)
-            fOut.WriteLine(txtbxA1.Text)
-            fOut.WriteLine(txtbxA2.Text)
-            fOut.WriteLine(txtbxK.Text)
-            fOut.WriteLine(lblOutput.Text)
+                fOut.WriteLine(txtbxTitle.Text)
+                If cbxMetric.Checked = True Then
+                    fOut.WriteLine("Metric")
+                Else
+                    fOut.WriteLine("English")
+                End If
+                fOut.WriteLine(txtbxV1.Text)
+                fOut.WriteLine(txtbxV2.Text)
+                fOut.WriteLine(txtbxA1.Text)
+                fOut.WriteLine(txtbxA2.Text)
+                fOut.WriteLine(txtbxK.Text)
+                fOut.WriteLine(lblOutput.Text)
 
-            fOut.Close()
+            Finally
+                fOut.Close()
+            End Try
 
         End If
 

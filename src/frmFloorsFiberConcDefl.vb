@@ -1057,35 +1057,38 @@ Public Class frmFloorsFiberConcDefl
         If result = Windows.Forms.DialogResult.OK Then
             ' False overwrites an existing file instead of appending to it.
             NewFile = New IO.StreamWriter(dlgSave.FileName, False)
-            NewFile.WriteLine(Me.txtbxTitle.Text)
-            If Me.cbxMetric.Checked = True Then
-                NewFile.WriteLine("Metric")
-            Else
-                NewFile.WriteLine("English")
-            End If
-            ' T and k are saved as typed, in the units named by the unit line, not as converted
-            ' values.
-            NewFile.WriteLine(Me.txtbxT.Text)
-            NewFile.WriteLine(Me.txtbxk.Text)
-            ' Load tokens mix digits and words, and Open compares them exactly, case included, so
-            ' any change here must be matched there.
-            If Me.rbtn25.Checked = True Then
-                NewFile.WriteLine("25")
-            ElseIf Me.rbtn50.Checked = True Then
-                NewFile.WriteLine("Fifty")
-            ElseIf Me.rbtn75.Checked = True Then
-                NewFile.WriteLine("SevenFive")
-            ElseIf Me.rbtn100.Checked = True Then
-                NewFile.WriteLine("100")
-            ElseIf Me.rbtn120.Checked = True Then
-                NewFile.WriteLine("onetwenty")
-            Else
-                NewFile.WriteLine("") 'no option chosen: the line stays, empty
-            End If
-            ' The displayed text is saved as it is, including "Invalid T", "Invalid k" or an empty
-            ' string.
-            NewFile.WriteLine(Me.lblOutput.Text) 'Saves the output value to the file
-            NewFile.Close()
+            Try
+                NewFile.WriteLine(Me.txtbxTitle.Text)
+                If Me.cbxMetric.Checked = True Then
+                    NewFile.WriteLine("Metric")
+                Else
+                    NewFile.WriteLine("English")
+                End If
+                ' T and k are saved as typed, in the units named by the unit line, not as converted
+                ' values.
+                NewFile.WriteLine(Me.txtbxT.Text)
+                NewFile.WriteLine(Me.txtbxk.Text)
+                ' Load tokens mix digits and words, and Open compares them exactly, case included, so
+                ' any change here must be matched there.
+                If Me.rbtn25.Checked = True Then
+                    NewFile.WriteLine("25")
+                ElseIf Me.rbtn50.Checked = True Then
+                    NewFile.WriteLine("Fifty")
+                ElseIf Me.rbtn75.Checked = True Then
+                    NewFile.WriteLine("SevenFive")
+                ElseIf Me.rbtn100.Checked = True Then
+                    NewFile.WriteLine("100")
+                ElseIf Me.rbtn120.Checked = True Then
+                    NewFile.WriteLine("onetwenty")
+                Else
+                    NewFile.WriteLine("") 'no option chosen: the line stays, empty
+                End If
+                ' The displayed text is saved as it is, including "Invalid T", "Invalid k" or an empty
+                ' string.
+                NewFile.WriteLine(Me.lblOutput.Text) 'Saves the output value to the file
+            Finally
+                NewFile.Close()
+            End Try
         End If
     End Sub
     ''' <summary>

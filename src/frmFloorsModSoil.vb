@@ -70,18 +70,21 @@ Public Class frmFloorsModSoil
         If dlgResult = System.Windows.Forms.DialogResult.OK Then
             ' Line order must match the reads in the Open handler.
             Dim writer As New System.IO.StreamWriter(dlgSave.FileName, False)
+            Try
 
-            writer.WriteLine(txtbxTitle.Text)
-            If cbxMetric.Checked Then
-                writer.WriteLine("Metric")
-            Else
-                writer.WriteLine("English")
-            End If
-            writer.WriteLine(txtbxh.Text)
-            writer.WriteLine(txtbxhs.Text)
-            writer.WriteLine(txtbxEf.Text)
-            writer.WriteLine(lblOutput.Text)
-            writer.Close()
+                writer.WriteLine(txtbxTitle.Text)
+                If cbxMetric.Checked Then
+                    writer.WriteLine("Metric")
+                Else
+                    writer.WriteLine("English")
+                End If
+                writer.WriteLine(txtbxh.Text)
+                writer.WriteLine(txtbxhs.Text)
+                writer.WriteLine(txtbxEf.Text)
+                writer.WriteLine(lblOutput.Text)
+            Finally
+                writer.Close()
+            End Try
         End If
     End Sub
 

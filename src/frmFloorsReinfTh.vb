@@ -92,29 +92,32 @@ Public Class frmFloorsReinfTh
             ' False overwrites an existing file. Open reads the lines back in this order: title,
             ' units, button, h, result.
             Dim strmWrite As New System.IO.StreamWriter(dlgSave.FileName, False)
-            strmWrite.WriteLine(txtbxTitle.Text)
+            Try
+                strmWrite.WriteLine(txtbxTitle.Text)
 
-            'Boolean: True = checked
-            If cbxMetric.Checked = True Then
-                strmWrite.WriteLine("Metric")
-            Else 'If box not checked
-                strmWrite.WriteLine("English")
-            End If
+                'Boolean: True = checked
+                If cbxMetric.Checked = True Then
+                    strmWrite.WriteLine("Metric")
+                Else 'If box not checked
+                    strmWrite.WriteLine("English")
+                End If
 
-            'Saving radio buttons
-            If btnOne.Checked = True Then
-                strmWrite.WriteLine("One")
-            ElseIf btnTwo.Checked = True Then
-                strmWrite.WriteLine("Two")
-            Else
-                strmWrite.WriteLine("") 'no option chosen: the line stays, empty
-            End If
+                'Saving radio buttons
+                If btnOne.Checked = True Then
+                    strmWrite.WriteLine("One")
+                ElseIf btnTwo.Checked = True Then
+                    strmWrite.WriteLine("Two")
+                Else
+                    strmWrite.WriteLine("") 'no option chosen: the line stays, empty
+                End If
 
 
-            strmWrite.WriteLine(txtbxh.Text)
-            strmWrite.WriteLine(lblOutput.Text)
+                strmWrite.WriteLine(txtbxh.Text)
+                strmWrite.WriteLine(lblOutput.Text)
 
-            strmWrite.Close()
+            Finally
+                strmWrite.Close()
+            End Try
 
         End If
     End Sub

@@ -84,22 +84,25 @@ Public Class frmFloorsSlabLength
 
         If dlgResult = Windows.Forms.DialogResult.OK Then
             objWriter = New IO.StreamWriter(dlgSave.FileName, False)
+            Try
 
-            objWriter.WriteLine(txtbxTitle.Text)
+                objWriter.WriteLine(txtbxTitle.Text)
 
-            If cbxMetric.Checked Then
-                objWriter.WriteLine("Metric")
-            Else
-                objWriter.WriteLine("English")
-            End If
+                If cbxMetric.Checked Then
+                    objWriter.WriteLine("Metric")
+                Else
+                    objWriter.WriteLine("English")
+                End If
 
-            objWriter.WriteLine(txtbxhr.Text)
-            objWriter.WriteLine(txtbxfs.Text)
-            objWriter.WriteLine(txtbxS.Text)
+                objWriter.WriteLine(txtbxhr.Text)
+                objWriter.WriteLine(txtbxfs.Text)
+                objWriter.WriteLine(txtbxS.Text)
 
-            objWriter.WriteLine(lblOutput.Text)
+                objWriter.WriteLine(lblOutput.Text)
 
-            objWriter.Close()
+            Finally
+                objWriter.Close()
+            End Try
 
         End If
     End Sub

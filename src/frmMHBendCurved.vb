@@ -109,18 +109,21 @@ Public Class frmMHBendCurved
             ' The file is six lines in a fixed order; the open routine reads them back in the same
             ' order.
             Dim fileToSave As New System.IO.StreamWriter(dlgSave.FileName, False)
-            '6 rows of data
-            fileToSave.WriteLine(txtbxTitle.Text)
-            If cbxMetric.Checked = True Then
-                fileToSave.WriteLine("Metric")
-            Else
-                fileToSave.WriteLine("English")
-            End If
-            fileToSave.WriteLine(txtbxV1.Text)
-            fileToSave.WriteLine(txtbxAngleD.Text)
-            fileToSave.WriteLine(lblOutputK.Text)
-            fileToSave.WriteLine(lblOutput.Text)
-            fileToSave.Close()
+            Try
+                '6 rows of data
+                fileToSave.WriteLine(txtbxTitle.Text)
+                If cbxMetric.Checked = True Then
+                    fileToSave.WriteLine("Metric")
+                Else
+                    fileToSave.WriteLine("English")
+                End If
+                fileToSave.WriteLine(txtbxV1.Text)
+                fileToSave.WriteLine(txtbxAngleD.Text)
+                fileToSave.WriteLine(lblOutputK.Text)
+                fileToSave.WriteLine(lblOutput.Text)
+            Finally
+                fileToSave.Close()
+            End Try
         End If
     End Sub
     Private Sub ToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem1.Click

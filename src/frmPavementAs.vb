@@ -67,18 +67,21 @@ Public Class frmPavementAs
             ' The file holds seven lines: title, unit system, F, L, w, Fs and result. The open
             ' handler reads them back in this same order. An existing file is overwritten.
             Dim strmWriteFile As New System.IO.StreamWriter(dlgSave.FileName, False)
-            strmWriteFile.WriteLine(txtbxTitle.Text)
-            If cbxMetric.Checked Then
-                strmWriteFile.WriteLine("Metric")
-            Else
-                strmWriteFile.WriteLine("English")
-            End If
-            strmWriteFile.WriteLine(txtbxF.Text)
-            strmWriteFile.WriteLine(txtbxL.Text)
-            strmWriteFile.WriteLine(txtbxw.Text)
-            strmWriteFile.WriteLine(txtbxFs.Text)
-            strmWriteFile.WriteLine(lblOutput.Text)
-            strmWriteFile.Close()
+            Try
+                strmWriteFile.WriteLine(txtbxTitle.Text)
+                If cbxMetric.Checked Then
+                    strmWriteFile.WriteLine("Metric")
+                Else
+                    strmWriteFile.WriteLine("English")
+                End If
+                strmWriteFile.WriteLine(txtbxF.Text)
+                strmWriteFile.WriteLine(txtbxL.Text)
+                strmWriteFile.WriteLine(txtbxw.Text)
+                strmWriteFile.WriteLine(txtbxFs.Text)
+                strmWriteFile.WriteLine(lblOutput.Text)
+            Finally
+                strmWriteFile.Close()
+            End Try
         End If
     End Sub
     Private Sub ToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem1.Click

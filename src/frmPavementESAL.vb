@@ -53,16 +53,19 @@ Public Class frmPavementESAL
         If Result = DialogResult.OK Then
             ' Overwrites any existing file.
             WriteFile = New IO.StreamWriter(dlgSave.FileName, False)
-            WriteFile.WriteLine(txtbxTitle.Text)
-            If cbxMetric.Checked Then
-                WriteFile.WriteLine("Metric")
-            Else
-                WriteFile.WriteLine("English")
-            End If
-            WriteFile.WriteLine(txtbxESALn.Text)
-            WriteFile.WriteLine(txtbxn.Text)
-            WriteFile.WriteLine(lblOutput.Text)
-            WriteFile.Close()
+            Try
+                WriteFile.WriteLine(txtbxTitle.Text)
+                If cbxMetric.Checked Then
+                    WriteFile.WriteLine("Metric")
+                Else
+                    WriteFile.WriteLine("English")
+                End If
+                WriteFile.WriteLine(txtbxESALn.Text)
+                WriteFile.WriteLine(txtbxn.Text)
+                WriteFile.WriteLine(lblOutput.Text)
+            Finally
+                WriteFile.Close()
+            End Try
         End If
     End Sub
 

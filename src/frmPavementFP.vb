@@ -257,52 +257,55 @@ Public Class frmPavementFP
         If drSave = Windows.Forms.DialogResult.OK Then
             ' False overwrites an existing file rather than appending to it.
             Dim objWriter As New System.IO.StreamWriter(dlgSave.FileName, False)
+            Try
 
-            ' A saved file holds five lines in this order: title, units, class key, DFI text,
-            ' shown result. The open handler reads them back in the same order.
-            objWriter.WriteLine(txtbxTitle.Text)
+                ' A saved file holds five lines in this order: title, units, class key, DFI text,
+                ' shown result. The open handler reads them back in the same order.
+                objWriter.WriteLine(txtbxTitle.Text)
 
-            If cbxMetric.Checked = True Then
-                objWriter.WriteLine("Metric")
-            Else
-                objWriter.WriteLine("English")
-            End If
+                If cbxMetric.Checked = True Then
+                    objWriter.WriteLine("Metric")
+                Else
+                    objWriter.WriteLine("English")
+                End If
 
-            strInputrbtn = ""
-            If rbtn5per100.Checked = True Then
-                strInputrbtn = "5per100"
-            End If
-            If rbtn20per100.Checked = True Then
-                strInputrbtn = "20per100"
-            End If
-            If rbtn5per115.Checked = True Then
-                strInputrbtn = "5per115"
-            End If
-            If rbtn15per115.Checked = True Then
-                strInputrbtn = "15per115"
-            End If
-            If rbtn2per135.Checked = True Then
-                strInputrbtn = "2per135"
-            End If
-            If rbtn7per135.Checked = True Then
-                strInputrbtn = "7per135"
-            End If
-            If rbtn2per150.Checked = True Then
-                strInputrbtn = "2per150"
-            End If
-            If rbtn5per150.Checked = True Then
-                strInputrbtn = "5per150"
-            End If
+                strInputrbtn = ""
+                If rbtn5per100.Checked = True Then
+                    strInputrbtn = "5per100"
+                End If
+                If rbtn20per100.Checked = True Then
+                    strInputrbtn = "20per100"
+                End If
+                If rbtn5per115.Checked = True Then
+                    strInputrbtn = "5per115"
+                End If
+                If rbtn15per115.Checked = True Then
+                    strInputrbtn = "15per115"
+                End If
+                If rbtn2per135.Checked = True Then
+                    strInputrbtn = "2per135"
+                End If
+                If rbtn7per135.Checked = True Then
+                    strInputrbtn = "7per135"
+                End If
+                If rbtn2per150.Checked = True Then
+                    strInputrbtn = "2per150"
+                End If
+                If rbtn5per150.Checked = True Then
+                    strInputrbtn = "5per150"
+                End If
 
-            objWriter.WriteLine(strInputrbtn)
-
-
-            objWriter.WriteLine(txtbxDFI.Text)
-            ' The result is saved as displayed, already rounded and in the chosen units.
-            objWriter.WriteLine(lblOutputFP.Text)
+                objWriter.WriteLine(strInputrbtn)
 
 
-            objWriter.Close()
+                objWriter.WriteLine(txtbxDFI.Text)
+                ' The result is saved as displayed, already rounded and in the chosen units.
+                objWriter.WriteLine(lblOutputFP.Text)
+
+
+            Finally
+                objWriter.Close()
+            End Try
 
         End If
     End Sub

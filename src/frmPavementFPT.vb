@@ -113,52 +113,55 @@ Public Class frmPavementFPT
             ' Overwrites any existing file. The line order written here must match the order read
             ' back in ToolStripMenuItem1_Click.
             dlgStreamWriter = New IO.StreamWriter(dlgSave.FileName, False)
-            dlgStreamWriter.WriteLine(txtbxTitle.Text)
-            If cbxMetric.Checked = True Then
-                dlgStreamWriter.WriteLine("Metric")
-            Else
-                dlgStreamWriter.WriteLine("English")
-            End If
-            If rbtnr06.Checked = True Then
-                strInputrbtn = "r06"
-            End If
-            If rbtnr08.Checked = True Then
-                strInputrbtn = "r08"
-            End If
-            If rbtnr10.Checked = True Then
-                strInputrbtn = "r10"
-            End If
-            If rbtnr12.Checked = True Then
-                strInputrbtn = "r12"
-            End If
-            If rbtnr14.Checked = True Then
-                strInputrbtn = "r14"
-            End If
-            If rbtnr16.Checked = True Then
-                strInputrbtn = "r16"
-            End If
-            If rbtnr18.Checked = True Then
-                strInputrbtn = "r18"
-            End If
-            If rbtnr20.Checked = True Then
-                strInputrbtn = "r20"
-            End If
-            If rbtnr25.Checked = True Then
-                strInputrbtn = "r25"
-            End If
-            If rbtnr30.Checked = True Then
-                strInputrbtn = "r30"
-            End If
-            ' With no r button checked, this writes whatever strInputrbtn last held from an
-            ' earlier save or open.
-            dlgStreamWriter.WriteLine(strInputrbtn)
-            dlgStreamWriter.WriteLine(txtbxFP.Text)
-            dlgStreamWriter.WriteLine(txtbxt.Text)
-            ' Outputs are stored as their displayed text and are not recalculated on open.
-            dlgStreamWriter.WriteLine(lblOutputc.Text)
-            dlgStreamWriter.WriteLine(lblOutputb.Text)
-            dlgStreamWriter.WriteLine(lblOutputs.Text)
-            dlgStreamWriter.Close()
+            Try
+                dlgStreamWriter.WriteLine(txtbxTitle.Text)
+                If cbxMetric.Checked = True Then
+                    dlgStreamWriter.WriteLine("Metric")
+                Else
+                    dlgStreamWriter.WriteLine("English")
+                End If
+                If rbtnr06.Checked = True Then
+                    strInputrbtn = "r06"
+                End If
+                If rbtnr08.Checked = True Then
+                    strInputrbtn = "r08"
+                End If
+                If rbtnr10.Checked = True Then
+                    strInputrbtn = "r10"
+                End If
+                If rbtnr12.Checked = True Then
+                    strInputrbtn = "r12"
+                End If
+                If rbtnr14.Checked = True Then
+                    strInputrbtn = "r14"
+                End If
+                If rbtnr16.Checked = True Then
+                    strInputrbtn = "r16"
+                End If
+                If rbtnr18.Checked = True Then
+                    strInputrbtn = "r18"
+                End If
+                If rbtnr20.Checked = True Then
+                    strInputrbtn = "r20"
+                End If
+                If rbtnr25.Checked = True Then
+                    strInputrbtn = "r25"
+                End If
+                If rbtnr30.Checked = True Then
+                    strInputrbtn = "r30"
+                End If
+                ' With no r button checked, this writes whatever strInputrbtn last held from an
+                ' earlier save or open.
+                dlgStreamWriter.WriteLine(strInputrbtn)
+                dlgStreamWriter.WriteLine(txtbxFP.Text)
+                dlgStreamWriter.WriteLine(txtbxt.Text)
+                ' Outputs are stored as their displayed text and are not recalculated on open.
+                dlgStreamWriter.WriteLine(lblOutputc.Text)
+                dlgStreamWriter.WriteLine(lblOutputb.Text)
+                dlgStreamWriter.WriteLine(lblOutputs.Text)
+            Finally
+                dlgStreamWriter.Close()
+            End Try
         End If
     End Sub
 

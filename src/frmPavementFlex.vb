@@ -131,24 +131,27 @@ Public Class frmPavementFlex
         If dlgResult = Windows.Forms.DialogResult.OK Then 'test to see if OK was clicked
             ' False overwrites an existing file instead of appending to it.
             objWriter = New System.IO.StreamWriter(dlgSave.FileName, False) 'open file named in dialog box for file i/o
-            'write contents into file
-            objWriter.WriteLine(txtbxTitle.Text)
-            If cbxMetric.Checked = True Then
-                objWriter.WriteLine("Metric")
-            Else
-                objWriter.WriteLine("English")
-            End If
-            ' These lines must stay in the same order the Open handler reads them: title, unit
-            ' system, six inputs, then two results.
-            objWriter.WriteLine(txtbxESALr.Text)
-            objWriter.WriteLine(txtbxZR.Text)
-            objWriter.WriteLine(txtbxSo.Text)
-            objWriter.WriteLine(txtbxSN.Text)
-            objWriter.WriteLine(txtbxdPSI.Text)
-            objWriter.WriteLine(txtbxMR.Text)
-            objWriter.WriteLine(lblOutput.Text)
-            objWriter.WriteLine(lblOutput2.Text)
-            objWriter.Close() 'close file when done
+            Try
+                'write contents into file
+                objWriter.WriteLine(txtbxTitle.Text)
+                If cbxMetric.Checked = True Then
+                    objWriter.WriteLine("Metric")
+                Else
+                    objWriter.WriteLine("English")
+                End If
+                ' These lines must stay in the same order the Open handler reads them: title, unit
+                ' system, six inputs, then two results.
+                objWriter.WriteLine(txtbxESALr.Text)
+                objWriter.WriteLine(txtbxZR.Text)
+                objWriter.WriteLine(txtbxSo.Text)
+                objWriter.WriteLine(txtbxSN.Text)
+                objWriter.WriteLine(txtbxdPSI.Text)
+                objWriter.WriteLine(txtbxMR.Text)
+                objWriter.WriteLine(lblOutput.Text)
+                objWriter.WriteLine(lblOutput2.Text)
+            Finally
+                objWriter.Close() 'close file when done
+            End Try
         End If
     End Sub
 

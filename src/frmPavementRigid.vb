@@ -192,30 +192,33 @@ Public Class frmPavementRigid
 
         If dlg = Windows.Forms.DialogResult.OK Then
             writer = New StreamWriter(dlgSave.FileName, False)
+            Try
 
-            writer.WriteLine(txtbxTitle.Text)
-            If cbxMetric.Checked = True Then
-                writer.WriteLine("Metric")
-            Else
-                writer.WriteLine("English")
-            End If
-            writer.WriteLine(txtbxESALr.Text)
-            writer.WriteLine(txtbxZR.Text)
-            writer.WriteLine(txtbxSo.Text)
-            writer.WriteLine(txtbxpt.Text)
-            writer.WriteLine(txtbxdPSI.Text)
-            writer.WriteLine(txtbxSc.Text)
-            writer.WriteLine(txtbxCd.Text)
-            writer.WriteLine(txtbxJ.Text)
-            writer.WriteLine(txtbxEc.Text)
-            writer.WriteLine(txtbxk.Text)
-            writer.WriteLine(txtbxD.Text)
+                writer.WriteLine(txtbxTitle.Text)
+                If cbxMetric.Checked = True Then
+                    writer.WriteLine("Metric")
+                Else
+                    writer.WriteLine("English")
+                End If
+                writer.WriteLine(txtbxESALr.Text)
+                writer.WriteLine(txtbxZR.Text)
+                writer.WriteLine(txtbxSo.Text)
+                writer.WriteLine(txtbxpt.Text)
+                writer.WriteLine(txtbxdPSI.Text)
+                writer.WriteLine(txtbxSc.Text)
+                writer.WriteLine(txtbxCd.Text)
+                writer.WriteLine(txtbxJ.Text)
+                writer.WriteLine(txtbxEc.Text)
+                writer.WriteLine(txtbxk.Text)
+                writer.WriteLine(txtbxD.Text)
 
-            writer.WriteLine(lblOutput.Text)
-            writer.WriteLine(lblOutput2.Text)
+                writer.WriteLine(lblOutput.Text)
+                writer.WriteLine(lblOutput2.Text)
 
 
-            writer.Close()
+            Finally
+                writer.Close()
+            End Try
 
         End If
 

@@ -120,27 +120,30 @@ Public Class frmPavementSN
         Dim result As DialogResult = dlgSave.ShowDialog()
         If result = Windows.Forms.DialogResult.OK Then
             Dim sw As New System.IO.StreamWriter(dlgSave.FileName, False)
+            Try
 
-            ' The line order here must match the reads in Open: title, unit word, the eight
-            ' inputs, then the result.
-            sw.WriteLine(txtbxTitle.Text)
-            If cbxMetric.Checked = True Then
-                sw.WriteLine("Metric")
-            Else
-                sw.WriteLine("English")
-            End If
+                ' The line order here must match the reads in Open: title, unit word, the eight
+                ' inputs, then the result.
+                sw.WriteLine(txtbxTitle.Text)
+                If cbxMetric.Checked = True Then
+                    sw.WriteLine("Metric")
+                Else
+                    sw.WriteLine("English")
+                End If
 
-            sw.WriteLine(txtbxta.Text)
-            sw.WriteLine(txtbxa1.Text)
-            sw.WriteLine(txtbxtb.Text)
-            sw.WriteLine(txtbxa2.Text)
-            sw.WriteLine(txtbxts.Text)
-            sw.WriteLine(txtbxa3.Text)
-            sw.WriteLine(txtbxtad.Text)
-            sw.WriteLine(txtbxa4.Text)
-            sw.WriteLine(lblOutput.Text)
+                sw.WriteLine(txtbxta.Text)
+                sw.WriteLine(txtbxa1.Text)
+                sw.WriteLine(txtbxtb.Text)
+                sw.WriteLine(txtbxa2.Text)
+                sw.WriteLine(txtbxts.Text)
+                sw.WriteLine(txtbxa3.Text)
+                sw.WriteLine(txtbxtad.Text)
+                sw.WriteLine(txtbxa4.Text)
+                sw.WriteLine(lblOutput.Text)
 
-            sw.Close()
+            Finally
+                sw.Close()
+            End Try
         End If
     End Sub
 

@@ -101,25 +101,28 @@ Public Class frmPipeFrictResist
 
         If dlgResult = Windows.Forms.DialogResult.OK Then
             OutFile = New System.IO.StreamWriter(dlgSave.FileName, False)
-            OutFile.WriteLine(txtbxTitle.Text)
-            If (cbxMetric.Checked = True) Then
-                OutFile.WriteLine("Metric")
-            Else
-                OutFile.WriteLine("English")
-            End If
-            OutFile.WriteLine(txtbxA.Text)
-            OutFile.WriteLine(txtbxfc.Text)
-            OutFile.WriteLine(txtbxCs.Text)
-            OutFile.WriteLine(txtbxw.Text)
-            OutFile.WriteLine(txtbxR.Text)
-            OutFile.WriteLine(txtbxH.Text)
-            OutFile.WriteLine(txtbxfp.Text)
-            OutFile.WriteLine(txtbxAngle.Text)
-            OutFile.WriteLine(txtbxD.Text)
-            OutFile.WriteLine(lblOutput.Text)
-            OutFile.WriteLine(lblOutputs.Text)
+            Try
+                OutFile.WriteLine(txtbxTitle.Text)
+                If (cbxMetric.Checked = True) Then
+                    OutFile.WriteLine("Metric")
+                Else
+                    OutFile.WriteLine("English")
+                End If
+                OutFile.WriteLine(txtbxA.Text)
+                OutFile.WriteLine(txtbxfc.Text)
+                OutFile.WriteLine(txtbxCs.Text)
+                OutFile.WriteLine(txtbxw.Text)
+                OutFile.WriteLine(txtbxR.Text)
+                OutFile.WriteLine(txtbxH.Text)
+                OutFile.WriteLine(txtbxfp.Text)
+                OutFile.WriteLine(txtbxAngle.Text)
+                OutFile.WriteLine(txtbxD.Text)
+                OutFile.WriteLine(lblOutput.Text)
+                OutFile.WriteLine(lblOutputs.Text)
 
-            OutFile.Close()
+            Finally
+                OutFile.Close()
+            End Try
         End If
 
     End Sub

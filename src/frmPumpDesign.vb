@@ -127,21 +127,24 @@ Public Class frmPumpDesign
         Dim SaveFile As System.Windows.Forms.DialogResult = dlgSave.ShowDialog
         If SaveFile = Windows.Forms.DialogResult.OK Then
             Dim writeFile As New System.IO.StreamWriter(dlgSave.FileName, False)
-            writeFile.WriteLine(txtbxTitle.Text)
-            If cbxMetric.Checked = True Then
-                writeFile.WriteLine("Metric")
-            Else
-                writeFile.WriteLine("English")
-            End If
-            writeFile.WriteLine(txtbxTDH.Text)
-            writeFile.WriteLine(txtbxGPM.Text)
-            writeFile.WriteLine(txtbxCFS.Text)
-            writeFile.WriteLine(txtbxPumpE.Text)
-            writeFile.WriteLine(txtbxMotorE.Text)
-            writeFile.WriteLine(lblOutputWHP.Text)
-            writeFile.WriteLine(lblOutputBHP.Text)
-            writeFile.WriteLine(lblOutputMtrIn.Text)
-            writeFile.Close() 'Close the stream
+            Try
+                writeFile.WriteLine(txtbxTitle.Text)
+                If cbxMetric.Checked = True Then
+                    writeFile.WriteLine("Metric")
+                Else
+                    writeFile.WriteLine("English")
+                End If
+                writeFile.WriteLine(txtbxTDH.Text)
+                writeFile.WriteLine(txtbxGPM.Text)
+                writeFile.WriteLine(txtbxCFS.Text)
+                writeFile.WriteLine(txtbxPumpE.Text)
+                writeFile.WriteLine(txtbxMotorE.Text)
+                writeFile.WriteLine(lblOutputWHP.Text)
+                writeFile.WriteLine(lblOutputBHP.Text)
+                writeFile.WriteLine(lblOutputMtrIn.Text)
+            Finally
+                writeFile.Close() 'Close the stream
+            End Try
         End If
     End Sub
 

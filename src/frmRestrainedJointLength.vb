@@ -80,22 +80,25 @@ Public Class frmRestrainedJointLength
         If dlgResult = Windows.Forms.DialogResult.OK Then
             ' False overwrites any existing file.
             objfile = New IO.StreamWriter(dlgSave.FileName, False)
-            ' The line order written here must match the read order when opening.
-            objfile.WriteLine(txtbxTitle.Text)
-            If cbxMetric.Checked = True Then
-                objfile.WriteLine("Metric")
-            Else
-                objfile.WriteLine("English")
-            End If
-            objfile.WriteLine(txtbxp.Text)
-            objfile.WriteLine(txtbxR.Text)
-            objfile.WriteLine(txtbxAngle.Text)
-            objfile.WriteLine(txtbxs.Text)
-            objfile.WriteLine(txtbxFS.Text)
-            objfile.WriteLine(txtbxD.Text)
-            objfile.WriteLine(txtbxf.Text)
-            objfile.WriteLine(lblOutput.Text)
-            objfile.Close()
+            Try
+                ' The line order written here must match the read order when opening.
+                objfile.WriteLine(txtbxTitle.Text)
+                If cbxMetric.Checked = True Then
+                    objfile.WriteLine("Metric")
+                Else
+                    objfile.WriteLine("English")
+                End If
+                objfile.WriteLine(txtbxp.Text)
+                objfile.WriteLine(txtbxR.Text)
+                objfile.WriteLine(txtbxAngle.Text)
+                objfile.WriteLine(txtbxs.Text)
+                objfile.WriteLine(txtbxFS.Text)
+                objfile.WriteLine(txtbxD.Text)
+                objfile.WriteLine(txtbxf.Text)
+                objfile.WriteLine(lblOutput.Text)
+            Finally
+                objfile.Close()
+            End Try
         End If
     End Sub
 

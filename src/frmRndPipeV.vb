@@ -105,28 +105,31 @@ Public Class frmRndPipeV
         If olsDlgResults = System.Windows.Forms.DialogResult.OK Then
             ' The line order written here must match the order read back in the Open handler.
             swOutfile = New IO.StreamWriter(dlgSave.FileName, False)
-            swOutfile.WriteLine(txtbxTitle.Text)
-            If cbxMetric.Checked = True Then
-                swOutfile.WriteLine("Metric")
-            Else
-                swOutfile.WriteLine("English")
-            End If
-            If rbtnFull.Checked = True Then
-                swOutfile.WriteLine("Full")
-            ElseIf rbtnThreeFourths.Checked = True Then
-                swOutfile.WriteLine("ThreeFourths")
-            ElseIf rbtnHalf.Checked = True Then
-                swOutfile.WriteLine("Half")
-            Else
-                swOutfile.WriteLine("") 'no option chosen: the line stays, empty
-            End If
+            Try
+                swOutfile.WriteLine(txtbxTitle.Text)
+                If cbxMetric.Checked = True Then
+                    swOutfile.WriteLine("Metric")
+                Else
+                    swOutfile.WriteLine("English")
+                End If
+                If rbtnFull.Checked = True Then
+                    swOutfile.WriteLine("Full")
+                ElseIf rbtnThreeFourths.Checked = True Then
+                    swOutfile.WriteLine("ThreeFourths")
+                ElseIf rbtnHalf.Checked = True Then
+                    swOutfile.WriteLine("Half")
+                Else
+                    swOutfile.WriteLine("") 'no option chosen: the line stays, empty
+                End If
 
-            swOutfile.WriteLine(txtbxD.Text)
-            swOutfile.WriteLine(txtbxS.Text)
-            swOutfile.WriteLine(txtbxn.Text)
-            swOutfile.WriteLine(lblOutput.Text)
+                swOutfile.WriteLine(txtbxD.Text)
+                swOutfile.WriteLine(txtbxS.Text)
+                swOutfile.WriteLine(txtbxn.Text)
+                swOutfile.WriteLine(lblOutput.Text)
 
-            swOutfile.Close()
+            Finally
+                swOutfile.Close()
+            End Try
 
         End If
     End Sub

@@ -73,20 +73,23 @@ Public Class frmStormWtrModRatMet
             ' The file holds seven lines: title, unit word, C, I, F, A and the output. The open
             ' handler reads them back in this same order.
             Dim objStream As New StreamWriter(dlgSave.FileName, False)
+            Try
 
-            objStream.WriteLine(txtbxTitle.Text)
-            If cbxMetric.Checked = True Then
-                objStream.WriteLine("Metric")
-            Else
-                objStream.WriteLine("English")
-            End If
-            objStream.WriteLine(txtbxC.Text)
-            objStream.WriteLine(txtbxI.Text)
-            objStream.WriteLine(txtbxF.Text)
-            objStream.WriteLine(txtbxA.Text)
-            objStream.WriteLine(lblOutput.Text)
+                objStream.WriteLine(txtbxTitle.Text)
+                If cbxMetric.Checked = True Then
+                    objStream.WriteLine("Metric")
+                Else
+                    objStream.WriteLine("English")
+                End If
+                objStream.WriteLine(txtbxC.Text)
+                objStream.WriteLine(txtbxI.Text)
+                objStream.WriteLine(txtbxF.Text)
+                objStream.WriteLine(txtbxA.Text)
+                objStream.WriteLine(lblOutput.Text)
 
-            objStream.Close()
+            Finally
+                objStream.Close()
+            End Try
         End If
     End Sub
 

@@ -120,22 +120,25 @@ Public Class frmStormWtrTCOFIzz
         If result2 = DialogResult.OK Then
             ' False overwrites an existing file. The line order must match what Open reads.
             Dim objWriter As New System.IO.StreamWriter(dlgSave.FileName, False)
+            Try
 
-            objWriter.WriteLine(txtbxTitle.Text)
-            If cbxMetric.Checked = True Then
-                objWriter.WriteLine("Metric")
-            Else
-                objWriter.WriteLine("English")
-            End If
-            objWriter.WriteLine(txtbxC.Text)
-            objWriter.WriteLine(txtbxI.Text)
-            objWriter.WriteLine(txtbxLo.Text)
-            objWriter.WriteLine(txtbxCr.Text)
-            objWriter.WriteLine(txtbxS.Text)
-            objWriter.WriteLine(lblOutputb.Text)
-            objWriter.WriteLine(lblOutputTc.Text)
+                objWriter.WriteLine(txtbxTitle.Text)
+                If cbxMetric.Checked = True Then
+                    objWriter.WriteLine("Metric")
+                Else
+                    objWriter.WriteLine("English")
+                End If
+                objWriter.WriteLine(txtbxC.Text)
+                objWriter.WriteLine(txtbxI.Text)
+                objWriter.WriteLine(txtbxLo.Text)
+                objWriter.WriteLine(txtbxCr.Text)
+                objWriter.WriteLine(txtbxS.Text)
+                objWriter.WriteLine(lblOutputb.Text)
+                objWriter.WriteLine(lblOutputTc.Text)
 
-            objWriter.Close()
+            Finally
+                objWriter.Close()
+            End Try
         End If
 
     End Sub

@@ -185,37 +185,40 @@ Public Class frmSurveyPtElv
         If result = Windows.Forms.DialogResult.OK Then
             ' False overwrites any existing file with the same name.
             Dim sw As New System.IO.StreamWriter(dlgSave.FileName, False)
+            Try
 
-            ' This writes 18 lines in a fixed order: title, units word, HI, five point/reading
-            ' pairs, then the five result labels. Open reads them back in exactly this order, so
-            ' both must change together.
-            sw.WriteLine(txtbxTitle.Text)
-            ' The units choice is only saved and restored. It does not change the arithmetic.
-            If cbxMetric.Checked = True Then
-                sw.WriteLine("Metric")
-            Else
-                sw.WriteLine("English")
-            End If
-            sw.WriteLine(txtbxHI.Text)
+                ' This writes 18 lines in a fixed order: title, units word, HI, five point/reading
+                ' pairs, then the five result labels. Open reads them back in exactly this order, so
+                ' both must change together.
+                sw.WriteLine(txtbxTitle.Text)
+                ' The units choice is only saved and restored. It does not change the arithmetic.
+                If cbxMetric.Checked = True Then
+                    sw.WriteLine("Metric")
+                Else
+                    sw.WriteLine("English")
+                End If
+                sw.WriteLine(txtbxHI.Text)
 
-            sw.WriteLine(txtbxPt1.Text)
-            sw.WriteLine(txtbxR1.Text)
-            sw.WriteLine(txtbxPt2.Text)
-            sw.WriteLine(txtbxR2.Text)
-            sw.WriteLine(txtbxPt3.Text)
-            sw.WriteLine(txtbxR3.Text)
-            sw.WriteLine(txtbxPt4.Text)
-            sw.WriteLine(txtbxR4.Text)
-            sw.WriteLine(txtbxPt5.Text)
-            sw.WriteLine(txtbxR5.Text)
+                sw.WriteLine(txtbxPt1.Text)
+                sw.WriteLine(txtbxR1.Text)
+                sw.WriteLine(txtbxPt2.Text)
+                sw.WriteLine(txtbxR2.Text)
+                sw.WriteLine(txtbxPt3.Text)
+                sw.WriteLine(txtbxR3.Text)
+                sw.WriteLine(txtbxPt4.Text)
+                sw.WriteLine(txtbxR4.Text)
+                sw.WriteLine(txtbxPt5.Text)
+                sw.WriteLine(txtbxR5.Text)
 
-            ' The displayed results are saved as text, not recomputed values.
-            sw.WriteLine(lblOutput1.Text)
-            sw.WriteLine(lblOutput2.Text)
-            sw.WriteLine(lblOutput3.Text)
-            sw.WriteLine(lblOutput4.Text)
-            sw.WriteLine(lblOutput5.Text)
-            sw.Close()
+                ' The displayed results are saved as text, not recomputed values.
+                sw.WriteLine(lblOutput1.Text)
+                sw.WriteLine(lblOutput2.Text)
+                sw.WriteLine(lblOutput3.Text)
+                sw.WriteLine(lblOutput4.Text)
+                sw.WriteLine(lblOutput5.Text)
+            Finally
+                sw.Close()
+            End Try
         End If
 
     End Sub

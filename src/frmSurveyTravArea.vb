@@ -193,30 +193,33 @@ Public Class frmSurveyTravArea
         If result = Windows.Forms.DialogResult.OK Then
             strFilename = dlgSave.FileName
             swrtFilewriter = New StreamWriter(strFilename, False)
+            Try
 
-            ' The file is fourteen lines: title, unit word, Y then X for points 1 to 5, then the
-            ' three output texts. Open reads them back in this same order.
-            swrtFilewriter.WriteLine(txtbxTitle.Text)
-            If cbxMetric.Checked Then
-                swrtFilewriter.WriteLine("Metric")
-            Else
-                swrtFilewriter.WriteLine("English")
-            End If
-            swrtFilewriter.WriteLine(txtbxY1.Text)
-            swrtFilewriter.WriteLine(txtbxX1.Text)
-            swrtFilewriter.WriteLine(txtbxY2.Text)
-            swrtFilewriter.WriteLine(txtbxX2.Text)
-            swrtFilewriter.WriteLine(txtbxY3.Text)
-            swrtFilewriter.WriteLine(txtbxX3.Text)
-            swrtFilewriter.WriteLine(txtbxY4.Text)
-            swrtFilewriter.WriteLine(txtbxX4.Text)
-            swrtFilewriter.WriteLine(txtbxY5.Text)
-            swrtFilewriter.WriteLine(txtbxX5.Text)
-            ' Outputs are saved as their formatted text and reloaded without recalculating.
-            swrtFilewriter.WriteLine(lblOutput1.Text)
-            swrtFilewriter.WriteLine(lblOutput2.Text)
-            swrtFilewriter.WriteLine(lblOutput3.Text)
-            swrtFilewriter.Close()
+                ' The file is fourteen lines: title, unit word, Y then X for points 1 to 5, then the
+                ' three output texts. Open reads them back in this same order.
+                swrtFilewriter.WriteLine(txtbxTitle.Text)
+                If cbxMetric.Checked Then
+                    swrtFilewriter.WriteLine("Metric")
+                Else
+                    swrtFilewriter.WriteLine("English")
+                End If
+                swrtFilewriter.WriteLine(txtbxY1.Text)
+                swrtFilewriter.WriteLine(txtbxX1.Text)
+                swrtFilewriter.WriteLine(txtbxY2.Text)
+                swrtFilewriter.WriteLine(txtbxX2.Text)
+                swrtFilewriter.WriteLine(txtbxY3.Text)
+                swrtFilewriter.WriteLine(txtbxX3.Text)
+                swrtFilewriter.WriteLine(txtbxY4.Text)
+                swrtFilewriter.WriteLine(txtbxX4.Text)
+                swrtFilewriter.WriteLine(txtbxY5.Text)
+                swrtFilewriter.WriteLine(txtbxX5.Text)
+                ' Outputs are saved as their formatted text and reloaded without recalculating.
+                swrtFilewriter.WriteLine(lblOutput1.Text)
+                swrtFilewriter.WriteLine(lblOutput2.Text)
+                swrtFilewriter.WriteLine(lblOutput3.Text)
+            Finally
+                swrtFilewriter.Close()
+            End Try
         End If
     End Sub
 

@@ -185,37 +185,40 @@ Public Class frmSurveyVolGrdSq
         If result2 = Windows.Forms.DialogResult.OK Then 'Test button
             ' False overwrites any existing file.
             Dim writer As New IO.StreamWriter(dlgSave.FileName, False)
+            Try
 
-            ' The file is 15 lines in this order: title, unit word, the five 1-2 inputs, the five
-            ' 3-4 inputs, L, then the three outputs. Open reads the lines in the same order, so
-            ' both lists must change together.
-            writer.WriteLine(txtbxTitle.Text)
+                ' The file is 15 lines in this order: title, unit word, the five 1-2 inputs, the five
+                ' 3-4 inputs, L, then the three outputs. Open reads the lines in the same order, so
+                ' both lists must change together.
+                writer.WriteLine(txtbxTitle.Text)
 
-            If cbxMetric.Checked Then
-                writer.WriteLine("Metric")
-            Else : writer.WriteLine("English")
-            End If
+                If cbxMetric.Checked Then
+                    writer.WriteLine("Metric")
+                Else : writer.WriteLine("English")
+                End If
 
-            writer.WriteLine(txtbxPt1El1.Text)
-            writer.WriteLine(txtbxPt1El2.Text)
-            writer.WriteLine(txtbxPt2El1.Text)
-            writer.WriteLine(txtbxPt2El2.Text)
-            writer.WriteLine(txtbxL12.Text)
+                writer.WriteLine(txtbxPt1El1.Text)
+                writer.WriteLine(txtbxPt1El2.Text)
+                writer.WriteLine(txtbxPt2El1.Text)
+                writer.WriteLine(txtbxPt2El2.Text)
+                writer.WriteLine(txtbxL12.Text)
 
-            writer.WriteLine(txtbxPt3El1.Text)
-            writer.WriteLine(txtbxPt3El2.Text)
-            writer.WriteLine(txtbxPt4El1.Text)
-            writer.WriteLine(txtbxPt4El2.Text)
-            writer.WriteLine(txtbxL34.Text)
-            writer.WriteLine(txtbxL.Text)
+                writer.WriteLine(txtbxPt3El1.Text)
+                writer.WriteLine(txtbxPt3El2.Text)
+                writer.WriteLine(txtbxPt4El1.Text)
+                writer.WriteLine(txtbxPt4El2.Text)
+                writer.WriteLine(txtbxL34.Text)
+                writer.WriteLine(txtbxL.Text)
 
-            ' Outputs are stored as their formatted text. On reopening they are shown as stored
-            ' and are not recalculated.
-            writer.WriteLine(lblOutput1.Text)
-            writer.WriteLine(lblOutput2.Text)
-            writer.WriteLine(lblOutput3.Text)
+                ' Outputs are stored as their formatted text. On reopening they are shown as stored
+                ' and are not recalculated.
+                writer.WriteLine(lblOutput1.Text)
+                writer.WriteLine(lblOutput2.Text)
+                writer.WriteLine(lblOutput3.Text)
 
-            writer.Close()
+            Finally
+                writer.Close()
+            End Try
 
         End If
 

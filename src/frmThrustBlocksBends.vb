@@ -110,20 +110,23 @@ Public Class frmThrustBlocksBends
             ' False overwrites any existing file. The nine lines below must stay in the same order
             ' that Open reads them.
             writer = New StreamWriter(dlgSave.FileName, False) 'Start writer and give it filename from dialog box without appending it
-            writer.WriteLine(txtbxTitle.Text) 'Write Title to the file
-            If cbxMetric.Checked = True Then 'Record if metric units were checked
-                writer.WriteLine("Metric")
-            Else
-                writer.WriteLine("English")
-            End If
-            writer.WriteLine(txtbxp.Text) 'Write Pressure value to the file
-            writer.WriteLine(txtbxR.Text) 'Write radius value to the file
-            writer.WriteLine(txtbxAngle.Text) 'Write Angle value to the file
-            writer.WriteLine(txtbxa.Text) 'Write safe bearing value to the file  
-            writer.WriteLine(txtbxFS.Text) 'Write factor of safety value to the file
-            writer.WriteLine(lblOutputT.Text) 'Write Thrust value (outputT) to the file
-            writer.WriteLine(lblOutputA.Text) 'Write Area value (outputA) to the file
-            writer.Close() 'Close writer
+            Try
+                writer.WriteLine(txtbxTitle.Text) 'Write Title to the file
+                If cbxMetric.Checked = True Then 'Record if metric units were checked
+                    writer.WriteLine("Metric")
+                Else
+                    writer.WriteLine("English")
+                End If
+                writer.WriteLine(txtbxp.Text) 'Write Pressure value to the file
+                writer.WriteLine(txtbxR.Text) 'Write radius value to the file
+                writer.WriteLine(txtbxAngle.Text) 'Write Angle value to the file
+                writer.WriteLine(txtbxa.Text) 'Write safe bearing value to the file  
+                writer.WriteLine(txtbxFS.Text) 'Write factor of safety value to the file
+                writer.WriteLine(lblOutputT.Text) 'Write Thrust value (outputT) to the file
+                writer.WriteLine(lblOutputA.Text) 'Write Area value (outputA) to the file
+            Finally
+                writer.Close() 'Close writer
+            End Try
 
         End If
 

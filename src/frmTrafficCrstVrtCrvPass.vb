@@ -101,21 +101,24 @@ Public Class frmTrafficCrstVrtCrvPass
         If dlgResult = Windows.Forms.DialogResult.OK Then
             ' False overwrites an existing file.
             Dim srmWriter As New System.IO.StreamWriter(dlgSave.FileName, False)
+            Try
 
-            srmWriter.WriteLine(txtbxTitle.Text)
-            If cbxMetric.Checked = True Then
-                srmWriter.WriteLine("Metric")
-            Else
-                srmWriter.WriteLine("English")
-            End If
+                srmWriter.WriteLine(txtbxTitle.Text)
+                If cbxMetric.Checked = True Then
+                    srmWriter.WriteLine("Metric")
+                Else
+                    srmWriter.WriteLine("English")
+                End If
 
-            srmWriter.WriteLine(txtbxG1.Text)
-            srmWriter.WriteLine(txtbxG2.Text)
-            srmWriter.WriteLine(txtbxS.Text)
-            srmWriter.WriteLine(lblOutputLC.Text)
-            srmWriter.WriteLine(lblOutput.Text)
+                srmWriter.WriteLine(txtbxG1.Text)
+                srmWriter.WriteLine(txtbxG2.Text)
+                srmWriter.WriteLine(txtbxS.Text)
+                srmWriter.WriteLine(lblOutputLC.Text)
+                srmWriter.WriteLine(lblOutput.Text)
 
-            srmWriter.Close()
+            Finally
+                srmWriter.Close()
+            End Try
         End If
     End Sub
 

@@ -53,18 +53,21 @@ Public Class frmTrafficMinCrvRad
 
         If dlgResult = Windows.Forms.DialogResult.OK Then
             writer = New System.IO.StreamWriter(dlgSave.FileName, False)
-            ' The lines are title, units, speed, angle and result, and Open reads them back in
-            ' this same order.
-            writer.WriteLine(txtbxTitle.Text)
-            If cbxMetric.Checked = True Then
-                writer.WriteLine("Metric")
-            Else
-                writer.WriteLine("English")
-            End If
-            writer.WriteLine(txtbxMPH.Text)
-            writer.WriteLine(txtbxANG.Text)
-            writer.WriteLine(lblOutput.Text)
-            writer.Close()
+            Try
+                ' The lines are title, units, speed, angle and result, and Open reads them back in
+                ' this same order.
+                writer.WriteLine(txtbxTitle.Text)
+                If cbxMetric.Checked = True Then
+                    writer.WriteLine("Metric")
+                Else
+                    writer.WriteLine("English")
+                End If
+                writer.WriteLine(txtbxMPH.Text)
+                writer.WriteLine(txtbxANG.Text)
+                writer.WriteLine(lblOutput.Text)
+            Finally
+                writer.Close()
+            End Try
         End If
     End Sub
     Private Sub ToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem1.Click

@@ -99,20 +99,23 @@ Public Class frmTrenchLDRigidPipe
         dtlgResults2 = dlgSave.ShowDialog
         If dtlgResults2 = Windows.Forms.DialogResult.OK Then
             stroutput = New IO.StreamWriter(dlgSave.FileName, False)
-            stroutput.WriteLine(txtbxTitle.Text)
+            Try
+                stroutput.WriteLine(txtbxTitle.Text)
 
-            If cbxMetric.Checked Then
-                stroutput.WriteLine("Metric")
-            Else : stroutput.WriteLine("English")
-            End If
+                If cbxMetric.Checked Then
+                    stroutput.WriteLine("Metric")
+                Else : stroutput.WriteLine("English")
+                End If
 
 
-            stroutput.WriteLine(txtbxCt.Text)
-            stroutput.WriteLine(txtbxw.Text)
-            stroutput.WriteLine(txtbxBt.Text)
-            stroutput.WriteLine(lblOutput.Text)
+                stroutput.WriteLine(txtbxCt.Text)
+                stroutput.WriteLine(txtbxw.Text)
+                stroutput.WriteLine(txtbxBt.Text)
+                stroutput.WriteLine(lblOutput.Text)
 
-            stroutput.Close()
+            Finally
+                stroutput.Close()
+            End Try
         End If
     End Sub
 

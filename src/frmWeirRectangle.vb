@@ -139,30 +139,33 @@ Public Class frmWeirRectangle
         If drsultDialog = Windows.Forms.DialogResult.OK Then
             ' False overwrites an existing file.
             stmwrOutputData = New System.IO.StreamWriter(dlgSave.FileName, False)
-            stmwrOutputData.WriteLine(txtbxTitle.Text)
-            If cbxMetric.Checked = True Then
-                stmwrOutputData.WriteLine("Metric")
-            Else
-                stmwrOutputData.WriteLine("English")
-            End If
+            Try
+                stmwrOutputData.WriteLine(txtbxTitle.Text)
+                If cbxMetric.Checked = True Then
+                    stmwrOutputData.WriteLine("Metric")
+                Else
+                    stmwrOutputData.WriteLine("English")
+                End If
 
-            ' With no side selected, strInputN keeps whatever it last held.
-            If rbtn0.Checked = True Then
-                strInputN = "Zero"
-            ElseIf rbtn1.Checked = True Then
-                strInputN = "one"
-            ElseIf rbtn2.Checked = True Then
-                strInputN = "two"
-            End If
+                ' With no side selected, strInputN keeps whatever it last held.
+                If rbtn0.Checked = True Then
+                    strInputN = "Zero"
+                ElseIf rbtn1.Checked = True Then
+                    strInputN = "one"
+                ElseIf rbtn2.Checked = True Then
+                    strInputN = "two"
+                End If
 
-            stmwrOutputData.WriteLine(strInputN)
+                stmwrOutputData.WriteLine(strInputN)
 
-            stmwrOutputData.WriteLine(txtbxH.Text)
-            stmwrOutputData.WriteLine(txtbxB.Text)
-            stmwrOutputData.WriteLine(txtbxY.Text)
-            stmwrOutputData.WriteLine(lblOutput.Text)
+                stmwrOutputData.WriteLine(txtbxH.Text)
+                stmwrOutputData.WriteLine(txtbxB.Text)
+                stmwrOutputData.WriteLine(txtbxY.Text)
+                stmwrOutputData.WriteLine(lblOutput.Text)
 
-            stmwrOutputData.Close()
+            Finally
+                stmwrOutputData.Close()
+            End Try
         End If
     End Sub
 
