@@ -21,6 +21,18 @@ Public Class CulvertTests
         ' a span below one half (metres) gives W / S = 29.06, 29 barrels
         FormDriver.Calculate(form, "btnCalc2", "txtbxS=0.4")
         Assert.Equal("29", form.lblOutputN.Text)
+        ' a span over twice W still takes one barrel
+        FormDriver.Calculate(form, "btnCalc2", "txtbxS=30")
+        Assert.Equal({"1", "410.000"}, {form.lblOutputN.Text, form.lblOutputQN.Text})
+    End Sub
+
+    ' AR / A or 4AR / (pi D^2) below one half still takes one barrel carrying the whole flow
+    <Theory>
+    <InlineData("frmCulvertSelRnd", "txtbxHWmax=10", "txtbxDmax=6", "txtbxQ=10", "txtbxD=3")>
+    <InlineData("frmCulvertSelOth", "txtbxHWmax=3", "txtbxDmax=1.5", "txtbxQ=10", "txtbxA=10")>
+    Public Sub SmallFlowTakesOneBarrel(ByVal form As String, ByVal ParamArray inputs() As String)
+        Assert.Equal("1.00", FormDriver.Result(form, "btnCalc", "lblOutputN", inputs))
+        Assert.Equal("10.000", FormDriver.Result(form, "btnCalc", "lblOutputQN", inputs))
     End Sub
 
     <Fact>

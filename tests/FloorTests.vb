@@ -3,6 +3,7 @@ Public Class FloorTests
     <Theory>
     <InlineData("frmFloorsModSoil", "3.30", "txtbxh=6", "txtbxhs=4", "txtbxEf=4000000")>
     <InlineData("frmFloorsReinfTh", "0.38", "btnOne=on", "txtbxh=10")>
+    <InlineData("frmFloorsReinfTh", "h value out of range", "btnTwo=on", "txtbxh=7.5")>
     <InlineData("frmFloorsSlabLength", "136.405", "txtbxhr=6", "txtbxfs=60000", "txtbxS=0.5")>
     Public Sub CalculatesItsDesignQuantity(ByVal form As String, ByVal expected As String, ByVal ParamArray inputs() As String)
         Assert.Equal(expected, FormDriver.Result(form, "btnCalculate", "lblOutput", inputs))

@@ -18,4 +18,30 @@ Public Class GravitySewerTests
         FormDriver.AssertBadInputLeavesResult(form, "btnCalculate", "lblOutput", "txtbxD")
     End Sub
 
+    ' After Clear, new sizes with no flow depth chosen give no result from the old depth's A and R
+    <Theory>
+    <InlineData("frmRndPipeV", "lblOutput", "txtbxD=24", "txtbxn=0.013", "txtbxS=0.01")>
+    <InlineData("frmArchPipeQ", "lblOutputCFS", "txtbxD=48", "txtbxB=72", "txtbxn=0.013", "txtbxS=0.005")>
+    <InlineData("frmArchPipeS", "lblOutputS", "txtbxD=24", "txtbxB=36", "txtbxn=0.013", "txtbxQ=200")>
+    Public Sub NoFlowDepthChosenGivesNoResult(ByVal formName As String, ByVal output As String, ByVal ParamArray inputs() As String)
+        Dim form = CType(Activator.CreateInstance(GetType(frmCECalc).Assembly.GetType("CE_Calc_Design." & formName)), Form)
+        FormDriver.Calculate(form, "btnCalculate", inputs.Concat({"rbtnFull=on"}).ToArray())
+        Assert.NotEqual("", FormDriver.Shown(form, output))
+        FormDriver.Calculate(form, "btnClear")
+        FormDriver.Calculate(form, "btnCalculate", inputs)
+        Assert.Equal("", FormDriver.Shown(form, output))
+        form.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub BendAngleOutsideTheBandsGivesNoLoss()
+        ' 1.524 m/s = 5 fps at 30 degrees: K = 0.16, H = 0.062 ft = 0.019 m
+        Dim form As New frmMHBendCurved
+        form.cbxMetric.Checked = True
+        FormDriver.Calculate(form, "btnCalculate", "txtbxV1=1.524", "txtbxAngleD=30")
+        Assert.Equal({"0.16", "0.019"}, {form.lblOutputK.Text, form.lblOutput.Text})
+        FormDriver.Calculate(form, "btnCalculate", "txtbxAngleD=95")
+        Assert.Equal({"", "0.000"}, {form.lblOutputK.Text, form.lblOutput.Text})
+    End Sub
+
 End Class

@@ -19,6 +19,7 @@ Public Class TrafficTests
         Assert.Equal("LC > S", form.lblOutputLC.Text)
         FormDriver.Click(form.btnCalculate)
         Assert.Equal("591.27", form.lblOutput.Text)
+        FormDriver.AssertBadInputLeavesResult(form, "btnCalculate", "lblOutput", "txtbxG2")
     End Sub
 
 End Class
