@@ -148,13 +148,13 @@ Public Class frmCulvertSelRnd
     End Sub
 
     Private Sub ReferenceToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ReferenceToolStripMenuItem.Click
-        Dim NewFluvialForm As New frmReferences
-        NewFluvialForm.Show(Me)
+        Dim NewReferencesForm As New frmReferences
+        NewReferencesForm.Show(Me)
     End Sub
 
     Private Sub ConversionsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ConversionsToolStripMenuItem.Click
-        Dim NewFluvialForm As New frmUnitConversion
-        NewFluvialForm.Show(Me)
+        Dim NewConversionForm As New frmUnitConversion
+        NewConversionForm.Show(Me)
     End Sub
 
     Private Sub CalculatorToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CalculatorToolStripMenuItem.Click

@@ -91,28 +91,28 @@ Public Class frmCulvertsICSubmerged
         If result = Windows.Forms.DialogResult.OK Then
             ' File layout is one value per line: title, unit word, A, Q, S, D, c, Y, HW. Open
             ' reads in exactly this order, so change both together.
-            Dim FileStream As New System.IO.StreamWriter(dlgSave.FileName, False)
+            Dim FileWriter As New System.IO.StreamWriter(dlgSave.FileName, False)
             Try
 
-                FileStream.WriteLine(txtbxTitle.Text)
+                FileWriter.WriteLine(txtbxTitle.Text)
 
                 If cbxMetric.Checked = True Then
-                    FileStream.WriteLine("Metric")
+                    FileWriter.WriteLine("Metric")
                 Else
-                    FileStream.WriteLine("English")
+                    FileWriter.WriteLine("English")
                 End If
 
-                FileStream.WriteLine(txtbxA.Text)
-                FileStream.WriteLine(txtbxQ.Text)
-                FileStream.WriteLine(txtbxS.Text)
-                FileStream.WriteLine(txtbxD.Text)
-                FileStream.WriteLine(txtbxc.Text)
-                FileStream.WriteLine(txtbxY.Text)
-                FileStream.WriteLine(lblOutputHW.Text)
+                FileWriter.WriteLine(txtbxA.Text)
+                FileWriter.WriteLine(txtbxQ.Text)
+                FileWriter.WriteLine(txtbxS.Text)
+                FileWriter.WriteLine(txtbxD.Text)
+                FileWriter.WriteLine(txtbxc.Text)
+                FileWriter.WriteLine(txtbxY.Text)
+                FileWriter.WriteLine(lblOutputHW.Text)
 
 
             Finally
-                FileStream.Close()
+                FileWriter.Close()
             End Try
 
 
@@ -125,11 +125,11 @@ Public Class frmCulvertsICSubmerged
 
         If result = Windows.Forms.DialogResult.OK Then
 
-            Dim FileStream As New System.IO.StreamReader(dlgOpen.FileName)
+            Dim FileReader As New System.IO.StreamReader(dlgOpen.FileName)
 
-            txtbxTitle.Text = FileStream.ReadLine
+            txtbxTitle.Text = FileReader.ReadLine
 
-            strMetric = FileStream.ReadLine
+            strMetric = FileReader.ReadLine
             ' Any line other than exactly "Metric", including a missing line, selects English
             ' units.
             If strMetric = "Metric" Then
@@ -140,17 +140,17 @@ Public Class frmCulvertsICSubmerged
 
             ' Assigning Text raises TextChanged, which re-parses each input, so Calculate works on
             ' loaded values without retyping.
-            txtbxA.Text = FileStream.ReadLine
-            txtbxQ.Text = FileStream.ReadLine
-            txtbxS.Text = FileStream.ReadLine
-            txtbxD.Text = FileStream.ReadLine
-            txtbxc.Text = FileStream.ReadLine
-            txtbxY.Text = FileStream.ReadLine
+            txtbxA.Text = FileReader.ReadLine
+            txtbxQ.Text = FileReader.ReadLine
+            txtbxS.Text = FileReader.ReadLine
+            txtbxD.Text = FileReader.ReadLine
+            txtbxc.Text = FileReader.ReadLine
+            txtbxY.Text = FileReader.ReadLine
             ' The saved result is shown as stored, not recomputed from the loaded inputs.
-            lblOutputHW.Text = FileStream.ReadLine
+            lblOutputHW.Text = FileReader.ReadLine
 
 
-            FileStream.Close()
+            FileReader.Close()
         End If
     End Sub
 
