@@ -181,8 +181,7 @@ Public Class frmChannelQRectangle
         Diagnostics.Process.Start("C:\Windows\System32\Calc.exe")
     End Sub
     Private Sub TablesToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TablesToolStripMenuItem.Click
-        Dim adobe As String = "C:\Program Files\CE Calc\References\Design Coefficient Tables.pdf"
-        Diagnostics.Process.Start(adobe)
+        Diagnostics.Process.Start("C:\Program Files\CE Calc\References\Design Coefficient Tables.pdf")
     End Sub
     Private Sub btnClear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClear.Click
         txtbxTitle.Text = ""

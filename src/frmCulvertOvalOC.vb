@@ -138,7 +138,7 @@ Public Class frmCulvertOvalOC
 
             ' Shows three decimals, e.g. 2.089; the save file stores this formatted text, not the
             ' full value.
-            lblOutputH.Text = FormatNumber(CType(dblOutputH.ToString, String), 3)
+            lblOutputH.Text = FormatNumber(dblOutputH.ToString, 3)
 
         Else
 

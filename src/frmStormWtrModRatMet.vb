@@ -138,13 +138,11 @@ Public Class frmStormWtrModRatMet
     End Sub
 
     Private Sub CalculatorToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CalculatorToolStripMenuItem.Click
-        Dim myProg As System.Diagnostics.Process
-        myProg = System.Diagnostics.Process.Start("C:\Windows\System32\Calc.exe")
+        System.Diagnostics.Process.Start("C:\Windows\System32\Calc.exe")
     End Sub
 
     Private Sub TablesToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TablesToolStripMenuItem.Click
-        Dim myProg As System.Diagnostics.Process
-        myProg = System.Diagnostics.Process.Start("C:\Program Files\CE Calc\References\Design Coefficient Tables.pdf")
+        System.Diagnostics.Process.Start("C:\Program Files\CE Calc\References\Design Coefficient Tables.pdf")
     End Sub
 
     Private Sub btnClear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClear.Click

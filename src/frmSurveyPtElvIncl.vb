@@ -231,8 +231,7 @@ Public Class frmSurveyPtElvIncl
     End Sub
 
     Private Sub CalculatorToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CalculatorToolStripMenuItem.Click
-        Dim mycalc As String = "C:\Windows\System32\Calc.exe"
-        System.Diagnostics.Process.Start(mycalc)
+        System.Diagnostics.Process.Start("C:\Windows\System32\Calc.exe")
     End Sub
 
 End Class

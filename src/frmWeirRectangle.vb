@@ -191,8 +191,7 @@ Public Class frmWeirRectangle
 
     Private Sub CalculatorToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CalculatorToolStripMenuItem.Click
         'Open Calculator Utility'
-        Dim objProcess As System.Diagnostics.Process
-        objProcess = System.Diagnostics.Process.Start("C:\Windows\System32\Calc.exe")
+        System.Diagnostics.Process.Start("C:\Windows\System32\Calc.exe")
 
     End Sub
 
