@@ -128,7 +128,7 @@ Public Class frmChannelQTrapezoid
     End Sub
 
     Private Sub ToolStripMenuItem4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem4.Click
-        PrintForm1.Print(Me, 2)
+        PrintForm1.Print(Me, PowerPacks.Printing.PrintForm.PrintOption.FullWindow)
     End Sub
 
     Private Sub ToolStripMenuItem3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem3.Click

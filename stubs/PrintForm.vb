@@ -7,7 +7,6 @@ Namespace Global.Microsoft.VisualBasic.PowerPacks.Printing
     Public Class PrintForm
         Inherits System.ComponentModel.Component
 
-        ' FullWindow is 2: two forms pass the number 2 to print the whole window.
         Public Enum PrintOption
             ClientAreaOnly = 1
             FullWindow = 2
