@@ -25,9 +25,14 @@ Friend Class FormDriver
         Click(form.Controls.Find(button, True).Single())
     End Sub
 
+    ' A new calculation form of the type named.
+    Public Shared Function Make(ByVal formName As String) As Form
+        Return CType(Activator.CreateInstance(GetType(frmCECalc).Assembly.GetType("CE_Calc_Design." & formName)), Form)
+    End Function
+
     ' Opens the calculation form named, calculates, and returns what the output control shows.
     Public Shared Function Result(ByVal formName As String, ByVal button As String, ByVal output As String, ByVal inputs() As String) As String
-        Using form = CType(Activator.CreateInstance(GetType(frmCECalc).Assembly.GetType("CE_Calc_Design." & formName)), Form)
+        Using form = Make(formName)
             Calculate(form, button, inputs)
             Return Shown(form, output)
         End Using

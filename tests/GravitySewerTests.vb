@@ -24,7 +24,7 @@ Public Class GravitySewerTests
     <InlineData("frmArchPipeQ", "lblOutputCFS", "txtbxD=48", "txtbxB=72", "txtbxn=0.013", "txtbxS=0.005")>
     <InlineData("frmArchPipeS", "lblOutputS", "txtbxD=24", "txtbxB=36", "txtbxn=0.013", "txtbxQ=200")>
     Public Sub NoFlowDepthChosenGivesNoResult(ByVal formName As String, ByVal output As String, ByVal ParamArray inputs() As String)
-        Dim form = CType(Activator.CreateInstance(GetType(frmCECalc).Assembly.GetType("CE_Calc_Design." & formName)), Form)
+        Dim form = FormDriver.Make(formName)
         FormDriver.Calculate(form, "btnCalculate", inputs.Concat({"rbtnFull=on"}).ToArray())
         Assert.NotEqual("", FormDriver.Shown(form, output))
         FormDriver.Calculate(form, "btnClear")
