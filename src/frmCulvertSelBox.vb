@@ -55,6 +55,10 @@ Public Class frmCulvertSelBox
 
             'calculate required cross section area (AR)
             dblOutputAR = 0.45 * dblInputQ / (dblOutputHal ^ 0.5)
+            If cbxMetric.Checked = True Then
+                ' 0.45 is for cfs and ft: Q goes to cfs, Hal to ft, and AR back from sf to sm.
+                dblOutputAR = (0.45 * dblInputQ * 35.314666213) / ((dblOutputHal * 3.280839895) ^ 0.5) * 0.09290304
+            End If
             ' With Q = 300, AR = 0.45 * 300 / 7 ^ 0.5, which is about 51.03. Then W = 51.03 / 6,
             ' about 8.505.
             lblOutputAR.Text = FormatNumber(dblOutputAR.ToString, 3)
@@ -178,8 +182,7 @@ Public Class frmCulvertSelBox
 
             'unit system
             strMetric = objReader.ReadLine()
-            ' Any other line, including a missing one, is read as English. The metric box changes
-            ' no formula; it is only saved and restored.
+            ' Any other line, including a missing one, is read as English.
             If strMetric = "Metric" Then
                 cbxMetric.Checked = True
             Else

@@ -35,6 +35,10 @@ Public Class frmCulvertSelOth
             ' Hal must be above zero; zero gives infinity and a negative value gives NaN. With
             ' HWmax = 6, Dmax = 4 and Q = 100, Hal = 4 and AR = 0.45 × 100 / 2 = 22.5.
             dblOutputAR = 0.45 * dblInputQ / (dblOutputHal) ^ 0.5
+            If cbxMetric.Checked = True Then
+                ' 0.45 is for cfs and ft: Q goes to cfs, Hal to ft, and AR back from sf to sm.
+                dblOutputAR = (0.45 * dblInputQ * 35.314666213) / ((dblOutputHal * 3.280839895) ^ 0.5) * 0.09290304
+            End If
             lblOutputAR.Text = FormatNumber(dblOutputAR.ToString, 3)
             dblOutputN = dblOutputAR / dblInputA
             ' The whole part of AR / A, so with AR = 10.2 and A = 3 this gives 3.
@@ -116,8 +120,7 @@ Public Class frmCulvertSelOth
             strstrm = New System.IO.StreamReader(dlgOpen.FileName)
             txtbxTitle.Text = strstrm.ReadLine
             strMetric = strstrm.ReadLine
-            ' Any second line other than "Metric" is read as English. The checkbox is only saved
-            ' and restored, and the calculation uses no unit factor.
+            ' Any second line other than "Metric" is read as English.
             If strMetric = "Metric" Then
                 cbxMetric.Checked = True
             Else

@@ -49,6 +49,10 @@ Public Class frmCulvertSelRnd
             dblOutputHal = dblInputHWmax - dblInputDmax / 2             'Allowable Head (Hal) = HWmax - Dmax/2
             lblOutputHal.Text = FormatNumber(dblOutputHal.ToString, 3)
             dblOutputAR = (0.45 * dblInputQ) / (dblOutputHal ^ 0.5)     'Required Cross Section Area (AR) = 0.45Q/Hal^0.5
+            If cbxMetric.Checked = True Then
+                ' 0.45 is for cfs and ft: Q goes to cfs, Hal to ft, and AR back from sf to sm.
+                dblOutputAR = (0.45 * dblInputQ * 35.314666213) / ((dblOutputHal * 3.280839895) ^ 0.5) * 0.09290304
+            End If
             lblOutputAR.Text = FormatNumber(dblOutputAR.ToString, 3)
             ' 3.1416 stands in for pi.
             dblOutputN = (4 * dblOutputAR) / (3.1416 * dblInputD ^ 2)   'Number of Barrels (N) = 4AR/pi D^2
@@ -126,8 +130,7 @@ Public Class frmCulvertSelRnd
             Dim filein As New System.IO.StreamReader(dlgOpen.FileName)
             txtbxTitle.Text = filein.ReadLine
             strMetric = filein.ReadLine
-            ' Any text other than "Metric" loads as English. The check box is only saved and
-            ' restored, and the calculation never reads it.
+            ' Any text other than "Metric" loads as English.
             If strMetric = "Metric" Then
                 cbxMetric.Checked = True
             Else

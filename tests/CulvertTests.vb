@@ -3,6 +3,9 @@ Public Class CulvertTests
     <Theory>
     <InlineData("frmCulvertSelRnd", "lblOutputQN", "42.857", "txtbxHWmax=10", "txtbxDmax=6", "txtbxQ=300", "txtbxD=3")>
     <InlineData("frmCulvertSelOth", "lblOutputQN", "2.000", "txtbxHWmax=3", "txtbxDmax=1.5", "txtbxQ=8", "txtbxA=0.65")>
+    <InlineData("frmCulvertSelRnd", "lblOutputQN", "1.500", "cbxMetric=on", "txtbxHWmax=3", "txtbxDmax=1.2", "txtbxQ=3", "txtbxD=0.9")>
+    <InlineData("frmCulvertSelOth", "lblOutputQN", "1.000", "cbxMetric=on", "txtbxHWmax=3", "txtbxDmax=1.2", "txtbxQ=3", "txtbxA=0.6")>
+    <InlineData("frmCulvertSelBox", "lblOutputW", "1.315", "cbxMetric=on", "txtbxHWmax=3", "txtbxDmax=1.2", "txtbxQ=3")>
     <InlineData("frmCulvertsICSubmerged", "lblOutputHW", "5.159", "txtbxA=12.57", "txtbxQ=100", "txtbxS=0.02", "txtbxD=4", "txtbxc=0.0398", "txtbxY=0.67")>
     <InlineData("frmCulvertsBoxOC", "lblOutputH", "1.166", "txtbxKe=0.5", "txtbxD=4", "txtbxn=0.012", "txtbxL=100", "txtbxQ=100")>
     <InlineData("frmCulvertsArchPipeOC", "lblOutputH", "17.718", "txtbxKe=0.5", "txtbxB=2", "txtbxD=1", "txtbxn=0.02", "txtbxL=100", "txtbxQ=20")>
